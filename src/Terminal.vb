@@ -1,0 +1,119 @@
+Imports Microsoft.Win32
+Imports System.Threading
+Imports System.IO.Ports
+Imports WindowsApplication1.clsLEDC
+
+Module Terminal_mod
+    Public lbErrors As New List(Of String)
+    Public Function TimeStamp() As String
+        TimeStamp = Format(Now, "dd-MMM-yy HH:mm") & vbTab
+    End Function
+
+    Public Sub addError(ByVal FncName As String, ByVal ErrDesc As String)
+        lbErrors.Add(TimeStamp & vbTab & FncName & vbTab & ErrDesc)
+    End Sub
+
+#Region "Common Serial Data Parsing"
+    Dim DelimiterWhiteSpace() As Char = New [Char]() {" ", ControlChars.Verticaltab, ControlChars.Formfeed, ControlChars.CrLf}
+
+    ''' <summary>
+    ''' Applies 19200 baud, 8 data bits, no parity and one stop bit; only the first space-separated
+    ''' token of strPort becomes the port name, so "COM3 USB" gives COM3.
+    ''' </summary>
+    Public Sub OpenSerialPort(ByVal strPort As String, ByVal msPort As IO.Ports.SerialPort)
+        Dim varsplit As Object
+        ' An already open port keeps its current settings.
+        If msPort.IsOpen = True Then Exit Sub
+        varsplit = Split(strPort, " ")
+        If UBound(varsplit) >= 0 Then
+            msPort.PortName = varsplit(0) 'Which COM port to open
+        Else : Exit Sub
+        End If
+        msPort.BaudRate = 19200
+        msPort.DataBits = 8
+        msPort.Parity = System.IO.Ports.Parity.None
+        msPort.DiscardNull = False
+        msPort.StopBits = StopBits.One
+        msPort.ReadTimeout = 2000
+        msPort.WriteTimeout = 500
+
+    End Sub
+
+#End Region
+
+End Module
+
+Class clsLEDC
+    Dim lngControllerCount As Long
+    Dim eLEDCType As eLEDC_Type
+    Dim strStatusMessage As String
+    Dim myControllerList As List(Of clsLEDC)
+    Dim lngCommPort As Long
+
+    Public Sub New(ByVal strPort As String, ByVal msPort As IO.Ports.SerialPort, Optional ByVal matchWithName As Boolean = False)
+        Dim varSplit() As String
+        Dim strTempName As String
+
+        myControllerList = New List(Of clsLEDC)
+        If strPort = "" Then
+            strStatusMessage = "No controller detected on " & strPort
+            Exit Sub
+        End If
+        OpenSerialPort(strPort, msPort)
+        If Not msPort.IsOpen Then
+            Exit Sub
+        End If
+
+        Dim strResp = ReadSerialData(msPort, vbCr, 0.3)
+        varSplit = strResp.Split(":")
+
+        If varSplit(0) = "LEDCD" Or varSplit(0) = "LEDC" Then
+            ' Keeps the text after the first four characters, so "LEDCD" yields "D".
+            eLEDCType = Right(varSplit(0), varSplit(0).Length - 4)
+        Else
+            strStatusMessage = "Controller not determined: " & varSplit(0)
+        End If
+        ' A response without a colon throws here.
+        strTempName = varSplit(1)
+        lngControllerCount += 1 'Will not support multiple controllers
+        'Save the status string.
+        strStatusMessage = eLEDCType.ToString() & ":  Connected successfully"
+        PurgeSerialPort(msPort)
+
+    End Sub
+
+    Public Function [Type]() As eLEDC_Type
+        Return eLEDCType
+    End Function
+
+    Public Function Status() As String
+        Return strStatusMessage
+    End Function
+
+#Region "Specialized Functions and its overloads"
+
+    Public Function SetVoltage(ByVal CHID As String, ByVal msPort As IO.Ports.SerialPort, ByVal Value As Double) As String
+        ' Value is formatted with the current culture, so 2.5 on channel 1 sends "2.5V1" followed
+        ' by CR LF.
+        SetVoltage = WriteSerialData_no_response(msPort, Value & "V" & CHID & vbCrLf) 'Command, exit on error or timeout
+    End Function
+
+    Public Function GetVoltage(ByVal CHID As String, ByVal msPort As IO.Ports.SerialPort) As Double
+        Dim lf_string, VR_string As String
+        lf_string = ReadSerialData(msPort, vbCr, 0.3)
+
+        Dim varsplit As Object
+        varsplit = Split(lf_string, ":")
+        ' Returns 0 unless the second colon-separated field of the received line is "PS".
+        If Not varsplit(1) = "PS" Then Return 0
+
+        Dim strResp = WriteSerialData(msPort, "GV" & CHID & vbCrLf, 0.3)
+
+        VR_string = strResp.TrimStart("VR" & CHID & " ")
+        varsplit = Split(VR_string, eAddress.CR)
+        ' CDbl parses with the current culture, so the reply's decimal separator must match it.
+        GetVoltage = CDbl(varsplit(0))
+    End Function
+
+#End Region
+End Class

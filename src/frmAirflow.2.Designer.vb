@@ -1,0 +1,54 @@
+Partial Class frmAirflow
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtCh1HighHz As System.Windows.Forms.TextBox
+    Friend WithEvents txtCh1HighCfm As System.Windows.Forms.TextBox
+    Friend WithEvents txtCh1LowCfm As System.Windows.Forms.TextBox
+    Friend WithEvents txtCh1LowHz As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtCh2HighHz As System.Windows.Forms.TextBox
+    Friend WithEvents txtCh2HighCfm As System.Windows.Forms.TextBox
+    Friend WithEvents txtCh2LowCfm As System.Windows.Forms.TextBox
+    Friend WithEvents txtCh2LowHz As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtNumberOfActiveSensors As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtSensor1AmplitudeThreshold As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor2AmplitudeThreshold As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor3AmplitudeThreshold As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor4AmplitudeThreshold As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txtFlowFactor As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtFlowUnits As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtSensor4LfecOnAt As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor3LfecOnAt As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor2LfecOnAt As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor1LfecOnAt As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtSensor4LfecOffAt As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor3LfecOffAt As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor2LfecOffAt As System.Windows.Forms.TextBox
+    Friend WithEvents txtSensor1LfecOffAt As System.Windows.Forms.TextBox
+End Class

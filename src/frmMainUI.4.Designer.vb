@@ -1,0 +1,54 @@
+Partial Class frmMainUI
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblStripChartSeconds As System.Windows.Forms.Label
+    Friend WithEvents lblYaxisScaleMax As System.Windows.Forms.Label
+    Friend WithEvents lblYaxisScaleMin As System.Windows.Forms.Label
+    Friend WithEvents chkAutoYaxisScale As System.Windows.Forms.CheckBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents rbStripChartRun As System.Windows.Forms.RadioButton
+    Friend WithEvents rbStripChartStop As System.Windows.Forms.RadioButton
+    Friend WithEvents lblSetpointSource As System.Windows.Forms.Label
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeepOnPollToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GaugesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetGaugePositionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommunicatonsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupressMessagesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetDashboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkUseCfmAvg As System.Windows.Forms.CheckBox
+    Friend WithEvents lblCfmAvgNotActive As System.Windows.Forms.Label
+    Friend WithEvents CalibrationAdjustToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AirflowToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtPidD As System.Windows.Forms.TextBox
+    Friend WithEvents lblDebugModeActive As System.Windows.Forms.Label
+    Friend WithEvents AurflowUnitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BACnetCommunicationsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblPriorityLevelRelinquished As System.Windows.Forms.Label
+    Friend WithEvents btnDisplayDtune As System.Windows.Forms.Button
+    Friend WithEvents AddressSwitchSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lblDtuneActive As System.Windows.Forms.Label
+    Friend WithEvents lblDtuneActiveP As System.Windows.Forms.Label
+    Friend WithEvents lblDtuneActiveI As System.Windows.Forms.Label
+    Friend WithEvents cmdConfigAlarms As System.Windows.Forms.Button
+    Friend WithEvents pbDevLEDblack As System.Windows.Forms.PictureBox
+    Friend WithEvents pbDevLEDgreen As System.Windows.Forms.PictureBox
+    Friend WithEvents pbDevLEDred As System.Windows.Forms.PictureBox
+    Friend WithEvents lblDevAlarmStatus As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmsMainGaugeColors As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CFMAlarmBandColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointDeviationAlarmBandColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointMarkerColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefaultBandColorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CFMAlarmBandColorSelect As System.Windows.Forms.ToolStripMenuItem
+End Class
