@@ -79,11 +79,6 @@ Module Module1_CommStructures
         Dim pidFlow_setpoint_cmd As String
         Dim Hood_Total_Open_Area As String
 
-        ''' <summary>
-        ''' Configuration also declares cfmAlrm_status and devAlrm_status. ParsesData writes the
-        ''' alarm status only into the AVCConfiguration copies, so these two keep their initial
-        ''' value.
-        ''' </summary>
         Dim cfmAlrm_status As String
         Dim devAlrm_status As String
 
@@ -2488,7 +2483,7 @@ GoOn0:
 
                     ' These replies only confirm a command. They are counted, but there is nothing
                     ' to store.
-                    Case "flashrest"
+                    Case "flshRest"
 
                         TotalRxPacketsProcessed = TotalRxPacketsProcessed + 1
                         ParsesData = ParmDesc

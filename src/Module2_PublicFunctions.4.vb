@@ -207,11 +207,11 @@ SkipFlshCnt:
                 ' there is no copy between firmware levels.
                 ' replaced eSn with this printout
 
-                If InStr(xx, "devAlrm") And Val(VELNOLIAConfiguration.FWRevision) < 3.1 Then
+                If InStr(xx, "devAlrm") And Val(AVCConfiguration.FWRevision) < 3.1 Then
                     ' InStr gives a position, not a Boolean. Under Option Strict Off the And above
                     ' is bitwise with True as -1, so the result is nonzero only when the key is
                     ' found and the level is below 3.1. Both sides are always evaluated. This test
-                    ' reads VELNOLIAConfiguration.FWRevision, not FirmwareLevelTest.
+                    ' reads AVCConfiguration.FWRevision, not FirmwareLevelTest.
                     tempstr3 = "eSn="
                     xx = "eSn="
                 End If
@@ -309,22 +309,22 @@ SkipMfrDate:
                 If InStr(xx, "vavCfg=0") <> 0 Then
                     If (Val(FirmwareLevelTest) >= FirmwareLevelFHMStart And Val(FirmwareLevelTest) <= FirmwareLevelFHMEnd) Then
                         ' The commands below take every value from the vav0 fields of
-                        ' VELNOLIAConfiguration straight after ParsesData has run on the stripped
+                        ' AVCConfiguration straight after ParsesData has run on the stripped
                         ' line.
                         ParsesData(xx)
                         ' Each command is the channel, a sub-command and its values, each value
                         ' followed by a comma, then CR. The set command carries setpoint, minimum
                         ' and maximum volume; e.g. 100, 50 and 800 give "vavCfg=0,set,100,50,800,"
                         ' & CR.
-                        tempstr2 = "vavCfg=0,set," & VELNOLIAConfiguration.vav0_Cfg_setpoint & "," & VELNOLIAConfiguration.vav0_Cfg_cfmMinVol & "," & VELNOLIAConfiguration.vav0_Cfg_cfmMaxVol & "," & vbCr
+                        tempstr2 = "vavCfg=0,set," & AVCConfiguration.vav0_Cfg_setpoint & "," & AVCConfiguration.vav0_Cfg_cfmMinVol & "," & AVCConfiguration.vav0_Cfg_cfmMaxVol & "," & vbCr
                         ' Each alarm command carries in-delay, out-delay, lower limit, upper limit
                         ' and enable in that order; e.g. 5, 10, 80, 120 and 1 give
                         ' "vavCfg=0,cfmalrm,5,10,80,120,1," & CR.
-                        tempstr4 = "vavCfg=0,cfmalrm," & VELNOLIAConfiguration.vav0_Cfg_cfmAlarm_indelay & "," & VELNOLIAConfiguration.vav0_Cfg_cfmAlarm_outdelay & "," & VELNOLIAConfiguration.vav0_Cfg_cfmAlarm_lower_limit & "," & VELNOLIAConfiguration.vav0_Cfg_cfmAlarm_upper_limit & "," & VELNOLIAConfiguration.vav0_Cfg_cfmAlarm_enable & "," & vbCr
-                        tempstr5 = "vavCfg=0,cfmdev," & VELNOLIAConfiguration.vav0_Cfg_cfmDevalarm_indelay & "," & VELNOLIAConfiguration.vav0_Cfg_cfmDevalarm_outdelay & "," & VELNOLIAConfiguration.vav0_Cfg_cfmDevalarm_lower_limit & "," & VELNOLIAConfiguration.vav0_Cfg_cfmDevalarm_upper_limit & "," & VELNOLIAConfiguration.vav0_Cfg_cfmDevalarm_enable & "," & vbCr
-                        tempstr6 = "vavCfg=0,fvalrm," & VELNOLIAConfiguration.vav0_Cfg_fvAlarm_indelay & "," & VELNOLIAConfiguration.vav0_Cfg_fvAlarm_outdelay & "," & VELNOLIAConfiguration.vav0_Cfg_fvAlarm_lower_limit & "," & VELNOLIAConfiguration.vav0_Cfg_fvAlarm_upper_limit & "," & VELNOLIAConfiguration.vav0_Cfg_fvAlarm_enable & "," & vbCr
-                        tempstr7 = "vavCfg=0,fvdev," & VELNOLIAConfiguration.vav0_Cfg_fvdevAlarm_indelay & "," & VELNOLIAConfiguration.vav0_Cfg_fvdevAlarm_outdelay & "," & VELNOLIAConfiguration.vav0_Cfg_fvdevAlarm_lower_limit & "," & VELNOLIAConfiguration.vav0_Cfg_fvdevAlarm_upper_limit & "," & VELNOLIAConfiguration.vav0_Cfg_fvdevAlarm_enable & "," & vbCr
-                        tempstr8 = "vavCfg=0,sashalrm," & VELNOLIAConfiguration.vav0_Cfg_sashpositionalarm_indelay & "," & VELNOLIAConfiguration.vav0_Cfg_sashpositionalarm_outdelay & "," & VELNOLIAConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & VELNOLIAConfiguration.vav0_Cfg_sashpositionalarm_upper_limit & "," & VELNOLIAConfiguration.vav0_Cfg_sashpositionalarm_enable & "," & vbCr
+                        tempstr4 = "vavCfg=0,cfmalrm," & AVCConfiguration.vav0_Cfg_cfmAlarm_indelay & "," & AVCConfiguration.vav0_Cfg_cfmAlarm_outdelay & "," & AVCConfiguration.vav0_Cfg_cfmAlarm_lower_limit & "," & AVCConfiguration.vav0_Cfg_cfmAlarm_upper_limit & "," & AVCConfiguration.vav0_Cfg_cfmAlarm_enable & "," & vbCr
+                        tempstr5 = "vavCfg=0,cfmdev," & AVCConfiguration.vav0_Cfg_cfmDevalarm_indelay & "," & AVCConfiguration.vav0_Cfg_cfmDevalarm_outdelay & "," & AVCConfiguration.vav0_Cfg_cfmDevalarm_lower_limit & "," & AVCConfiguration.vav0_Cfg_cfmDevalarm_upper_limit & "," & AVCConfiguration.vav0_Cfg_cfmDevalarm_enable & "," & vbCr
+                        tempstr6 = "vavCfg=0,fvalrm," & AVCConfiguration.vav0_Cfg_fvAlarm_indelay & "," & AVCConfiguration.vav0_Cfg_fvAlarm_outdelay & "," & AVCConfiguration.vav0_Cfg_fvAlarm_lower_limit & "," & AVCConfiguration.vav0_Cfg_fvAlarm_upper_limit & "," & AVCConfiguration.vav0_Cfg_fvAlarm_enable & "," & vbCr
+                        tempstr7 = "vavCfg=0,fvdev," & AVCConfiguration.vav0_Cfg_fvdevAlarm_indelay & "," & AVCConfiguration.vav0_Cfg_fvdevAlarm_outdelay & "," & AVCConfiguration.vav0_Cfg_fvdevAlarm_lower_limit & "," & AVCConfiguration.vav0_Cfg_fvdevAlarm_upper_limit & "," & AVCConfiguration.vav0_Cfg_fvdevAlarm_enable & "," & vbCr
+                        tempstr8 = "vavCfg=0,sashalrm," & AVCConfiguration.vav0_Cfg_sashpositionalarm_indelay & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_outdelay & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_upper_limit & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_enable & "," & vbCr
 
                         ' The six commands go out in a fixed order, set first, and each waits for
                         ' its own reply before the next is sent.
@@ -513,12 +513,12 @@ SkipMfrDate:
                 If InStr(xx, "vavCfg=1") <> 0 Then
                     If (Val(FirmwareLevelTest) >= FirmwareLevelFHMStart And Val(FirmwareLevelTest) <= FirmwareLevelFHMEnd) Then
                         ParsesData(xx)
-                        tempstr2 = "vavCfg=1,set," & VELNOLIAConfiguration.vav1_Cfg_setpoint & "," & VELNOLIAConfiguration.vav1_Cfg_cfmMinVol & "," & VELNOLIAConfiguration.vav1_Cfg_cfmMaxVol & "," & vbCr
-                        tempstr4 = "vavCfg=1,cfmalrm," & VELNOLIAConfiguration.vav1_Cfg_cfmAlarm_indelay & "," & VELNOLIAConfiguration.vav1_Cfg_cfmAlarm_outdelay & "," & VELNOLIAConfiguration.vav1_Cfg_cfmAlarm_lower_limit & "," & VELNOLIAConfiguration.vav1_Cfg_cfmAlarm_upper_limit & "," & VELNOLIAConfiguration.vav1_Cfg_cfmAlarm_enable & "," & vbCr
-                        tempstr5 = "vavCfg=1,cfmdev," & VELNOLIAConfiguration.vav1_Cfg_cfmDevalarm_indelay & "," & VELNOLIAConfiguration.vav1_Cfg_cfmDevalarm_outdelay & "," & VELNOLIAConfiguration.vav1_Cfg_cfmDevalarm_lower_limit & "," & VELNOLIAConfiguration.vav1_Cfg_cfmDevalarm_upper_limit & "," & VELNOLIAConfiguration.vav1_Cfg_cfmDevalarm_enable & "," & vbCr
-                        tempstr6 = "vavCfg=1,fvalrm," & VELNOLIAConfiguration.vav1_Cfg_fvAlarm_indelay & "," & VELNOLIAConfiguration.vav1_Cfg_fvAlarm_outdelay & "," & VELNOLIAConfiguration.vav1_Cfg_fvAlarm_lower_limit & "," & VELNOLIAConfiguration.vav1_Cfg_fvAlarm_upper_limit & "," & VELNOLIAConfiguration.vav1_Cfg_fvAlarm_enable & "," & vbCr
-                        tempstr7 = "vavCfg=1,fvdev," & VELNOLIAConfiguration.vav1_Cfg_fvdevAlarm_indelay & "," & VELNOLIAConfiguration.vav1_Cfg_fvdevAlarm_outdelay & "," & VELNOLIAConfiguration.vav1_Cfg_fvdevAlarm_lower_limit & "," & VELNOLIAConfiguration.vav1_Cfg_fvdevAlarm_upper_limit & "," & VELNOLIAConfiguration.vav1_Cfg_fvdevAlarm_enable & "," & vbCr
-                        tempstr8 = "vavCfg=1,sashalrm," & VELNOLIAConfiguration.vav1_Cfg_sashpositionalarm_indelay & "," & VELNOLIAConfiguration.vav1_Cfg_sashpositionalarm_outdelay & "," & VELNOLIAConfiguration.vav1_Cfg_sashpositionalarm_lower_limit & "," & VELNOLIAConfiguration.vav1_Cfg_sashpositionalarm_upper_limit & "," & VELNOLIAConfiguration.vav1_Cfg_sashpositionalarm_enable & "," & vbCr
+                        tempstr2 = "vavCfg=1,set," & AVCConfiguration.vav1_Cfg_setpoint & "," & AVCConfiguration.vav1_Cfg_cfmMinVol & "," & AVCConfiguration.vav1_Cfg_cfmMaxVol & "," & vbCr
+                        tempstr4 = "vavCfg=1,cfmalrm," & AVCConfiguration.vav1_Cfg_cfmAlarm_indelay & "," & AVCConfiguration.vav1_Cfg_cfmAlarm_outdelay & "," & AVCConfiguration.vav1_Cfg_cfmAlarm_lower_limit & "," & AVCConfiguration.vav1_Cfg_cfmAlarm_upper_limit & "," & AVCConfiguration.vav1_Cfg_cfmAlarm_enable & "," & vbCr
+                        tempstr5 = "vavCfg=1,cfmdev," & AVCConfiguration.vav1_Cfg_cfmDevalarm_indelay & "," & AVCConfiguration.vav1_Cfg_cfmDevalarm_outdelay & "," & AVCConfiguration.vav1_Cfg_cfmDevalarm_lower_limit & "," & AVCConfiguration.vav1_Cfg_cfmDevalarm_upper_limit & "," & AVCConfiguration.vav1_Cfg_cfmDevalarm_enable & "," & vbCr
+                        tempstr6 = "vavCfg=1,fvalrm," & AVCConfiguration.vav1_Cfg_fvAlarm_indelay & "," & AVCConfiguration.vav1_Cfg_fvAlarm_outdelay & "," & AVCConfiguration.vav1_Cfg_fvAlarm_lower_limit & "," & AVCConfiguration.vav1_Cfg_fvAlarm_upper_limit & "," & AVCConfiguration.vav1_Cfg_fvAlarm_enable & "," & vbCr
+                        tempstr7 = "vavCfg=1,fvdev," & AVCConfiguration.vav1_Cfg_fvdevAlarm_indelay & "," & AVCConfiguration.vav1_Cfg_fvdevAlarm_outdelay & "," & AVCConfiguration.vav1_Cfg_fvdevAlarm_lower_limit & "," & AVCConfiguration.vav1_Cfg_fvdevAlarm_upper_limit & "," & AVCConfiguration.vav1_Cfg_fvdevAlarm_enable & "," & vbCr
+                        tempstr8 = "vavCfg=1,sashalrm," & AVCConfiguration.vav1_Cfg_sashpositionalarm_indelay & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_outdelay & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_lower_limit & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_upper_limit & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_enable & "," & vbCr
 
                         frmCommunications.SendMessage(tempstr2)
                         SetpointFlag = True
@@ -687,12 +687,12 @@ SkipMfrDate:
                 If InStr(xx, "vavCfg=2") <> 0 Then
                     If (Val(FirmwareLevelTest) >= FirmwareLevelFHMStart And Val(FirmwareLevelTest) <= FirmwareLevelFHMEnd) Then
                         ParsesData(xx)
-                        tempstr2 = "vavCfg=2,set," & VELNOLIAConfiguration.vav2_Cfg_setpoint & "," & VELNOLIAConfiguration.vav2_Cfg_cfmMinVol & "," & VELNOLIAConfiguration.vav2_Cfg_cfmMaxVol & "," & vbCr
-                        tempstr4 = "vavCfg=2,cfmalrm," & VELNOLIAConfiguration.vav2_Cfg_cfmAlarm_indelay & "," & VELNOLIAConfiguration.vav2_Cfg_cfmAlarm_outdelay & "," & VELNOLIAConfiguration.vav2_Cfg_cfmAlarm_lower_limit & "," & VELNOLIAConfiguration.vav2_Cfg_cfmAlarm_upper_limit & "," & VELNOLIAConfiguration.vav2_Cfg_cfmAlarm_enable & "," & vbCr
-                        tempstr5 = "vavCfg=2,cfmdev," & VELNOLIAConfiguration.vav2_Cfg_cfmDevalarm_indelay & "," & VELNOLIAConfiguration.vav2_Cfg_cfmDevalarm_outdelay & "," & VELNOLIAConfiguration.vav2_Cfg_cfmDevalarm_lower_limit & "," & VELNOLIAConfiguration.vav2_Cfg_cfmDevalarm_upper_limit & "," & VELNOLIAConfiguration.vav2_Cfg_cfmDevalarm_enable & "," & vbCr
-                        tempstr6 = "vavCfg=2,fvalrm," & VELNOLIAConfiguration.vav2_Cfg_fvAlarm_indelay & "," & VELNOLIAConfiguration.vav2_Cfg_fvAlarm_outdelay & "," & VELNOLIAConfiguration.vav2_Cfg_fvAlarm_lower_limit & "," & VELNOLIAConfiguration.vav2_Cfg_fvAlarm_upper_limit & "," & VELNOLIAConfiguration.vav2_Cfg_fvAlarm_enable & "," & vbCr
-                        tempstr7 = "vavCfg=2,fvdev," & VELNOLIAConfiguration.vav2_Cfg_fvdevAlarm_indelay & "," & VELNOLIAConfiguration.vav2_Cfg_fvdevAlarm_outdelay & "," & VELNOLIAConfiguration.vav2_Cfg_fvdevAlarm_lower_limit & "," & VELNOLIAConfiguration.vav2_Cfg_fvdevAlarm_upper_limit & "," & VELNOLIAConfiguration.vav2_Cfg_fvdevAlarm_enable & "," & vbCr
-                        tempstr8 = "vavCfg=2,sashalrm," & VELNOLIAConfiguration.vav2_Cfg_sashpositionalarm_indelay & "," & VELNOLIAConfiguration.vav2_Cfg_sashpositionalarm_outdelay & "," & VELNOLIAConfiguration.vav2_Cfg_sashpositionalarm_lower_limit & "," & VELNOLIAConfiguration.vav2_Cfg_sashpositionalarm_upper_limit & "," & VELNOLIAConfiguration.vav2_Cfg_sashpositionalarm_enable & "," & vbCr
+                        tempstr2 = "vavCfg=2,set," & AVCConfiguration.vav2_Cfg_setpoint & "," & AVCConfiguration.vav2_Cfg_cfmMinVol & "," & AVCConfiguration.vav2_Cfg_cfmMaxVol & "," & vbCr
+                        tempstr4 = "vavCfg=2,cfmalrm," & AVCConfiguration.vav2_Cfg_cfmAlarm_indelay & "," & AVCConfiguration.vav2_Cfg_cfmAlarm_outdelay & "," & AVCConfiguration.vav2_Cfg_cfmAlarm_lower_limit & "," & AVCConfiguration.vav2_Cfg_cfmAlarm_upper_limit & "," & AVCConfiguration.vav2_Cfg_cfmAlarm_enable & "," & vbCr
+                        tempstr5 = "vavCfg=2,cfmdev," & AVCConfiguration.vav2_Cfg_cfmDevalarm_indelay & "," & AVCConfiguration.vav2_Cfg_cfmDevalarm_outdelay & "," & AVCConfiguration.vav2_Cfg_cfmDevalarm_lower_limit & "," & AVCConfiguration.vav2_Cfg_cfmDevalarm_upper_limit & "," & AVCConfiguration.vav2_Cfg_cfmDevalarm_enable & "," & vbCr
+                        tempstr6 = "vavCfg=2,fvalrm," & AVCConfiguration.vav2_Cfg_fvAlarm_indelay & "," & AVCConfiguration.vav2_Cfg_fvAlarm_outdelay & "," & AVCConfiguration.vav2_Cfg_fvAlarm_lower_limit & "," & AVCConfiguration.vav2_Cfg_fvAlarm_upper_limit & "," & AVCConfiguration.vav2_Cfg_fvAlarm_enable & "," & vbCr
+                        tempstr7 = "vavCfg=2,fvdev," & AVCConfiguration.vav2_Cfg_fvdevAlarm_indelay & "," & AVCConfiguration.vav2_Cfg_fvdevAlarm_outdelay & "," & AVCConfiguration.vav2_Cfg_fvdevAlarm_lower_limit & "," & AVCConfiguration.vav2_Cfg_fvdevAlarm_upper_limit & "," & AVCConfiguration.vav2_Cfg_fvdevAlarm_enable & "," & vbCr
+                        tempstr8 = "vavCfg=2,sashalrm," & AVCConfiguration.vav2_Cfg_sashpositionalarm_indelay & "," & AVCConfiguration.vav2_Cfg_sashpositionalarm_outdelay & "," & AVCConfiguration.vav2_Cfg_sashpositionalarm_lower_limit & "," & AVCConfiguration.vav2_Cfg_sashpositionalarm_upper_limit & "," & AVCConfiguration.vav2_Cfg_sashpositionalarm_enable & "," & vbCr
 
                         frmCommunications.SendMessage(tempstr2)
                         SetpointFlag = True
@@ -860,12 +860,12 @@ SkipMfrDate:
                 If InStr(xx, "vavCfg=3") <> 0 Then
                     If (Val(FirmwareLevelTest) >= FirmwareLevelFHMStart And Val(FirmwareLevelTest) <= FirmwareLevelFHMEnd) Then
                         ParsesData(xx)
-                        tempstr2 = "vavCfg=3,set," & VELNOLIAConfiguration.vav3_Cfg_setpoint & "," & VELNOLIAConfiguration.vav3_Cfg_cfmMinVol & "," & VELNOLIAConfiguration.vav3_Cfg_cfmMaxVol & "," & vbCr
-                        tempstr4 = "vavCfg=3,cfmalrm," & VELNOLIAConfiguration.vav3_Cfg_cfmAlarm_indelay & "," & VELNOLIAConfiguration.vav3_Cfg_cfmAlarm_outdelay & "," & VELNOLIAConfiguration.vav3_Cfg_cfmAlarm_lower_limit & "," & VELNOLIAConfiguration.vav3_Cfg_cfmAlarm_upper_limit & "," & VELNOLIAConfiguration.vav3_Cfg_cfmAlarm_enable & "," & vbCr
-                        tempstr5 = "vavCfg=3,cfmdev," & VELNOLIAConfiguration.vav3_Cfg_cfmDevalarm_indelay & "," & VELNOLIAConfiguration.vav3_Cfg_cfmDevalarm_outdelay & "," & VELNOLIAConfiguration.vav3_Cfg_cfmDevalarm_lower_limit & "," & VELNOLIAConfiguration.vav3_Cfg_cfmDevalarm_upper_limit & "," & VELNOLIAConfiguration.vav3_Cfg_cfmDevalarm_enable & "," & vbCr
-                        tempstr6 = "vavCfg=3,fvalrm," & VELNOLIAConfiguration.vav3_Cfg_fvAlarm_indelay & "," & VELNOLIAConfiguration.vav3_Cfg_fvAlarm_outdelay & "," & VELNOLIAConfiguration.vav3_Cfg_fvAlarm_lower_limit & "," & VELNOLIAConfiguration.vav3_Cfg_fvAlarm_upper_limit & "," & VELNOLIAConfiguration.vav3_Cfg_fvAlarm_enable & "," & vbCr
-                        tempstr7 = "vavCfg=3,fvdev," & VELNOLIAConfiguration.vav3_Cfg_fvdevAlarm_indelay & "," & VELNOLIAConfiguration.vav3_Cfg_fvdevAlarm_outdelay & "," & VELNOLIAConfiguration.vav3_Cfg_fvdevAlarm_lower_limit & "," & VELNOLIAConfiguration.vav3_Cfg_fvdevAlarm_upper_limit & "," & VELNOLIAConfiguration.vav3_Cfg_fvdevAlarm_enable & "," & vbCr
-                        tempstr8 = "vavCfg=3,sashalrm," & VELNOLIAConfiguration.vav3_Cfg_sashpositionalarm_indelay & "," & VELNOLIAConfiguration.vav3_Cfg_sashpositionalarm_outdelay & "," & VELNOLIAConfiguration.vav3_Cfg_sashpositionalarm_lower_limit & "," & VELNOLIAConfiguration.vav3_Cfg_sashpositionalarm_upper_limit & "," & VELNOLIAConfiguration.vav3_Cfg_sashpositionalarm_enable & "," & vbCr
+                        tempstr2 = "vavCfg=3,set," & AVCConfiguration.vav3_Cfg_setpoint & "," & AVCConfiguration.vav3_Cfg_cfmMinVol & "," & AVCConfiguration.vav3_Cfg_cfmMaxVol & "," & vbCr
+                        tempstr4 = "vavCfg=3,cfmalrm," & AVCConfiguration.vav3_Cfg_cfmAlarm_indelay & "," & AVCConfiguration.vav3_Cfg_cfmAlarm_outdelay & "," & AVCConfiguration.vav3_Cfg_cfmAlarm_lower_limit & "," & AVCConfiguration.vav3_Cfg_cfmAlarm_upper_limit & "," & AVCConfiguration.vav3_Cfg_cfmAlarm_enable & "," & vbCr
+                        tempstr5 = "vavCfg=3,cfmdev," & AVCConfiguration.vav3_Cfg_cfmDevalarm_indelay & "," & AVCConfiguration.vav3_Cfg_cfmDevalarm_outdelay & "," & AVCConfiguration.vav3_Cfg_cfmDevalarm_lower_limit & "," & AVCConfiguration.vav3_Cfg_cfmDevalarm_upper_limit & "," & AVCConfiguration.vav3_Cfg_cfmDevalarm_enable & "," & vbCr
+                        tempstr6 = "vavCfg=3,fvalrm," & AVCConfiguration.vav3_Cfg_fvAlarm_indelay & "," & AVCConfiguration.vav3_Cfg_fvAlarm_outdelay & "," & AVCConfiguration.vav3_Cfg_fvAlarm_lower_limit & "," & AVCConfiguration.vav3_Cfg_fvAlarm_upper_limit & "," & AVCConfiguration.vav3_Cfg_fvAlarm_enable & "," & vbCr
+                        tempstr7 = "vavCfg=3,fvdev," & AVCConfiguration.vav3_Cfg_fvdevAlarm_indelay & "," & AVCConfiguration.vav3_Cfg_fvdevAlarm_outdelay & "," & AVCConfiguration.vav3_Cfg_fvdevAlarm_lower_limit & "," & AVCConfiguration.vav3_Cfg_fvdevAlarm_upper_limit & "," & AVCConfiguration.vav3_Cfg_fvdevAlarm_enable & "," & vbCr
+                        tempstr8 = "vavCfg=3,sashalrm," & AVCConfiguration.vav3_Cfg_sashpositionalarm_indelay & "," & AVCConfiguration.vav3_Cfg_sashpositionalarm_outdelay & "," & AVCConfiguration.vav3_Cfg_sashpositionalarm_lower_limit & "," & AVCConfiguration.vav3_Cfg_sashpositionalarm_upper_limit & "," & AVCConfiguration.vav3_Cfg_sashpositionalarm_enable & "," & vbCr
 
                         frmCommunications.SendMessage(tempstr2)
                         SetpointFlag = True

@@ -377,7 +377,7 @@ Partial Module Module2_PublicFunctions
                     ' because ShowDialog blocks until the dialog closes.
                     If Val(FirmwareLevelTest) > 5000000045 Then
                         frmConfigureFumehoodType.pnl5000000046.Visible = True
-                        If Not VELNOLIAConfiguration.HibernateMode Then
+                        If Not AVCConfiguration.HibernateMode Then
                             frmConfigureFumehoodType.pnl5000000046.Enabled = True
                         Else
                             frmConfigureFumehoodType.pnl5000000046.Enabled = False

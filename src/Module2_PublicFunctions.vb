@@ -39,6 +39,37 @@ Partial Module Module2_PublicFunctions
     Public LastCheckForUpdateNumOFDays As Object
     ' -------------------- Global Variables End ---------------------------------------
 
+    ''' <summary>
+    ''' Lets Enter (13), Backspace (8) and the characters in AllowedCharacters through; any other
+    ''' key beeps and is dropped.
+    ''' </summary>
+    Public Sub KeyPressService(ByVal sender As Object, ByVal e As KeyPressEventArgs, ByVal AllowedCharacters As String)
+        If Not Asc(e.KeyChar) = 13 And Not Asc(e.KeyChar) = 8 And InStr(AllowedCharacters, e.KeyChar) = 0 Then
+            Beep()
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Marks the edited control yellow. While the port is open the form's Cancel Change button
+    ''' shows, and its Update Controller button too unless KeyOption16 is set; otherwise the user
+    ''' is told to connect first.
+    ''' </summary>
+    Public Sub TestForSerialPort1Open(ByVal sender As Object)
+        Dim f As Form = sender.FindForm()
+        sender.BackColor = Color.Yellow
+        If frmCommunications.SerialPort1.IsOpen Then
+            f.Controls.Find("cmdUpdateScreen", True)(0).Visible = True
+            If KeyOption16 = False Then
+                For Each b In f.Controls.Find("cmdUpdateControllerAo", True).Concat(f.Controls.Find("cmdUpdateControllerView", True))
+                    b.Visible = True
+                Next
+            End If
+        Else
+            MsgBox("Connect to Controller First", MsgBoxStyle.Exclamation, "Controller Not Connected")
+        End If
+    End Sub
+
     Public Sub Exit_Program()
         Dim Exit_ProgramResult As Integer
 

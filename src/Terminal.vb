@@ -39,6 +39,55 @@ Module Terminal_mod
 
     End Sub
 
+    ''' <summary>
+    ''' Reads until the terminator (not returned) or until the time-out; "" on time-out.
+    ''' </summary>
+    Public Function ReadSerialData(ByVal msPort As IO.Ports.SerialPort, ByVal strTerminator As String, ByVal dblTimeout As Double) As String
+        msPort.ReadTimeout = dblTimeout * 1000
+        Try
+            ReadSerialData = msPort.ReadTo(strTerminator)
+        Catch ex As TimeoutException
+            ReadSerialData = ""
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Writes the command, then reads its CR-ended reply.
+    ''' </summary>
+    Public Function WriteSerialData(ByVal msPort As IO.Ports.SerialPort, ByVal strCommand As String, ByVal dblTimeout As Double) As String
+        WriteSerialData_no_response(msPort, strCommand)
+        WriteSerialData = ReadSerialData(msPort, vbCr, dblTimeout)
+    End Function
+
+    ''' <summary>
+    ''' Writes the command only; returns "" or the error met.
+    ''' </summary>
+    Public Function WriteSerialData_no_response(ByVal msPort As IO.Ports.SerialPort, ByVal strCommand As String) As String
+        Try
+            msPort.Write(strCommand)
+            WriteSerialData_no_response = ""
+        Catch ex As Exception
+            WriteSerialData_no_response = ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Discards what is waiting in both buffers.
+    ''' </summary>
+    Public Sub PurgeSerialPort(ByVal msPort As IO.Ports.SerialPort)
+        msPort.DiscardInBuffer()
+        msPort.DiscardOutBuffer()
+    End Sub
+
+    Public Enum eLEDC_Type
+        LEDC
+        LEDCD
+    End Enum
+
+    Public Class eAddress
+        Public Const CR As String = vbCr
+    End Class
+
 #End Region
 
 End Module

@@ -57,7 +57,7 @@ Partial Public Class frmCommunications
     ''' Runs each time the form regains focus, so a masking choice changed while away takes effect
     ''' on return.
     ''' </summary>
-    Private Sub frmCommunications_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmCommunications_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         txtPassword.UseSystemPasswordChar = HidePassword
         P(100) = 1
     End Sub
@@ -66,7 +66,7 @@ Partial Public Class frmCommunications
     ''' Echo is turned off whenever focus leaves, so it never stays on while the operator works in
     ''' another window.
     ''' </summary>
-    Private Sub frmCommunications_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmCommunications_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         chkEcho.CheckState = CheckState.Unchecked
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public Class frmCommunications
     ''' A close forced by the main screen skips the confirmation prompt; any other close asks the
     ''' operator first.
     ''' </summary>
-    Private Sub frmCommunications_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmCommunications_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If ForceCloseFromMainUI Then
             ' Teardown runs only when the port is open; if it is already closed, the connection
             ' flags are left as they are.

@@ -5,7 +5,7 @@ Partial Public Class frmConfigFormPg2_8x11
     ''' <summary>
     ''' Prints this page's client area on the printer the user picks; cancelling prints nothing.
     ''' </summary>
-    Sub PrintCalibrationForm()
+    Sub PrintCalibrationForm() Handles PrintToolStripMenuItem.Click
 
         DialogResult = PrintDialog1.ShowDialog          ' let user select printer in a dialog
         If DialogResult = Windows.Forms.DialogResult.OK Then

@@ -660,7 +660,7 @@ Partial Public Class frmMainUI
               ActiveFvDeviationLowLimit = (Val(AVCConfiguration.vav1_Cfg_fvdevAlarm_lower_limit) / 100)
               ActiveFvDeviationHighLimit = (Val(AVCConfiguration.vav1_Cfg_fvdevAlarm_upper_limit) / 100)
               ActiveFaceVelocitySetpoint = AVCConfiguration.vav1_Cfg_setpoint
-              lblDisplayFVSetpoint.Text = "Setpoint: " & AVCConfiguration.vav1_Cfg_setpoint
+              lblDisplayFVSetpoint.Text = "Setpoint: " & ConvertFpmToUiVelUnits(AVCConfiguration.vav1_Cfg_setpoint)
               'SETPOINT MARKERS
               MinDisplay = (AVCConfiguration.vav1_Cfg_setpoint - 1)
               MaxDisplay = MinDisplay + 3
@@ -687,7 +687,7 @@ Partial Public Class frmMainUI
               GaugeAirVelocity.RangeFills(1).Width = 3
               'HIGH LIMIT
               MinDisplay = AVCConfiguration.vav1_Cfg_fvAlarm_upper_limit
-              MaxDisplay = GaugeAirVelocity.Range.Maximum
+              MaxDisplay = ConvertUiVelUnitsToFpm(GaugeAirVelocity.Range.Maximum)
               If MaxDisplay <= MinDisplay Then MaxDisplay = MinDisplay + 1
               MinDisplay = ConvertFpmToUiVelUnits(MinDisplay)
               MaxDisplay = ConvertFpmToUiVelUnits(MaxDisplay)
@@ -724,7 +724,7 @@ Partial Public Class frmMainUI
               ActiveFvDeviationLowLimit = (Val(AVCConfiguration.vav2_Cfg_fvdevAlarm_lower_limit) / 100)
               ActiveFvDeviationHighLimit = (Val(AVCConfiguration.vav2_Cfg_fvdevAlarm_upper_limit) / 100)
               ActiveFaceVelocitySetpoint = AVCConfiguration.vav2_Cfg_setpoint
-              lblDisplayFVSetpoint.Text = "Setpoint: " & AVCConfiguration.vav2_Cfg_setpoint
+              lblDisplayFVSetpoint.Text = "Setpoint: " & ConvertFpmToUiVelUnits(AVCConfiguration.vav2_Cfg_setpoint)
               'SETPOINT MARKERS
               MinDisplay = (AVCConfiguration.vav2_Cfg_setpoint - 1)
               MaxDisplay = MinDisplay + 3
@@ -751,7 +751,7 @@ Partial Public Class frmMainUI
               GaugeAirVelocity.RangeFills(1).Width = 3
               'HIGH LIMIT
               MinDisplay = AVCConfiguration.vav2_Cfg_fvAlarm_upper_limit
-              MaxDisplay = GaugeAirVelocity.Range.Maximum
+              MaxDisplay = ConvertUiVelUnitsToFpm(GaugeAirVelocity.Range.Maximum)
               If MaxDisplay <= MinDisplay Then MaxDisplay = MinDisplay + 1
               MinDisplay = ConvertFpmToUiVelUnits(MinDisplay)
               MaxDisplay = ConvertFpmToUiVelUnits(MaxDisplay)
@@ -788,7 +788,7 @@ Partial Public Class frmMainUI
               ActiveFvDeviationLowLimit = (Val(AVCConfiguration.vav3_Cfg_fvdevAlarm_lower_limit) / 100)
               ActiveFvDeviationHighLimit = (Val(AVCConfiguration.vav3_Cfg_fvdevAlarm_upper_limit) / 100)
               ActiveFaceVelocitySetpoint = AVCConfiguration.vav3_Cfg_setpoint
-              lblDisplayFVSetpoint.Text = "Setpoint: " & AVCConfiguration.vav3_Cfg_setpoint
+              lblDisplayFVSetpoint.Text = "Setpoint: " & ConvertFpmToUiVelUnits(AVCConfiguration.vav3_Cfg_setpoint)
               'SETPOINT MARKERS
               MinDisplay = (AVCConfiguration.vav3_Cfg_setpoint - 1)
               If MinDisplay < 0 Then MinDisplay = 0
@@ -816,7 +816,7 @@ Partial Public Class frmMainUI
               GaugeAirVelocity.RangeFills(1).Width = 3
               'HIGH LIMIT
               MinDisplay = AVCConfiguration.vav3_Cfg_fvAlarm_upper_limit
-              MaxDisplay = GaugeAirVelocity.Range.Maximum
+              MaxDisplay = ConvertUiVelUnitsToFpm(GaugeAirVelocity.Range.Maximum)
               If MaxDisplay <= MinDisplay Then MaxDisplay = MinDisplay + 1
               MinDisplay = ConvertFpmToUiVelUnits(MinDisplay)
               MaxDisplay = ConvertFpmToUiVelUnits(MaxDisplay)

@@ -19,20 +19,124 @@ Partial Public Class frmMainUI
 #End Region
 
 #Region " Meter Generation Functions "
+    Public Sub AnalogOutput1GaugeCode()
+        Try
+            'Checks for Analog Output Values of 0
+            If Val(AVCConfiguration.aoScale1_FullScaleOutput) < 1 Then
+                AVCConfiguration.aoScale1_FullScaleOutput = "1"
+            End If
+
+            'Changes the setting stored for the Max Gauge Value for Analog Output 1 based on Settings
+            If AVCConfiguration.aoDataSource1 = 1 Then
+                GAO1max = ConvertCfmToUiUnits(Val(AVCConfiguration.aoScale1_FullScaleOutput))
+            ElseIf AVCConfiguration.aoDataSource1 = 2 Then
+                GAO1max = ConvertFpmToUiVelUnits(Val(AVCConfiguration.aoScale1_FullScaleOutput))
+            Else
+                GAO1max = Val(AVCConfiguration.aoScale1_FullScaleOutput)
+            End If
+            GaugeAnalogOut1.Range = New NationalInstruments.UI.Range(0, GAO1max)
+
+            'Changes the name of the Analog Out 1 Gauge and updates it's value based on
+            'what setting is selected for the Analog Out 1 source
+            Select Case AVCConfiguration.aoDataSource1
+                Case 0 ' Analog Output 1 Shuts Off Signal
+                    txtAnalogOut1Source.Text = "OFF"
+                    Label22.Text = "%" 'Unit Name
+
+                    'Sets Gauge OFF Value if higher than 0%
+                    If GaugeAnalogOut1.Range.Maximum < AVCConfiguration.aoOffValue1 Then
+                        GaugeAnalogOut1.Value = GaugeAnalogOut1.Range.Maximum
+                        lblAnalogOut1Value.Text = GaugeAnalogOut1.Range.Maximum
+                    Else
+                        GaugeAnalogOut1.Value = AVCConfiguration.aoOffValue1
+                        lblAnalogOut1Value.Text = AVCConfiguration.aoOffValue1
+                    End If
+                Case 1 ' Analog Output 1 Displays Flow
+                    txtAnalogOut1Source.Text = "MEASURED VOL." 'Change name on gauge
+                    Label22.Text = "Vol." 'Unit Name
+
+                    'Checks to see if the current flow is greater than gauge max value.  If so, sets flow to gauge max value
+                    If GaugeAnalogOut1.Range.Maximum < ConvertCfmToUiUnits(AVCMeasuredData.flow) Then
+                        GaugeAnalogOut1.Value = GaugeAnalogOut1.Range.Maximum
+                        lblAnalogOut1Value.Text = GaugeAnalogOut1.Range.Maximum
+                    Else
+                        GaugeAnalogOut1.Value = ConvertCfmToUiUnits(AVCMeasuredData.flow)
+                        lblAnalogOut1Value.Text = ConvertCfmToUiUnits(AVCMeasuredData.flow)
+                    End If
+
+                Case 2
+                    txtAnalogOut1Source.Text = "FACE VELOCITY" 'Change name on gauge
+                    Label22.Text = "Vel." 'Unit Name
+
+                    'Checks to see if the current flow is greater than gauge max value.  If so, sets flow to gauge max value
+                    If GaugeAnalogOut1.Range.Maximum < ConvertFpmToUiVelUnits(AVCMeasuredData.pidFlow_fv2) Then
+                        GaugeAnalogOut1.Value = GaugeAnalogOut1.Range.Maximum
+                        lblAnalogOut1Value.Text = GaugeAnalogOut1.Range.Maximum
+                    Else
+                        GaugeAnalogOut1.Value = ConvertFpmToUiVelUnits(AVCMeasuredData.pidFlow_fv2)
+                        lblAnalogOut1Value.Text = ConvertFpmToUiVelUnits(AVCMeasuredData.pidFlow_fv2)
+                    End If
+                Case 3 ' Analog Output 1 Displays Sash Position in inches
+                    txtAnalogOut1Source.Text = "SASH %OPEN" 'Change name on gauge
+                    Label22.Text = "%Open" 'Unit Name
+
+                    'Checks to see if the current psh is greater than gauge max value.  If so, sets psh to gauge max value
+                    If GaugeAnalogOut1.Range.Maximum < AVCMeasuredData.pidFlow_SashOpenPercent Then
+                        GaugeAnalogOut1.Value = GaugeAnalogOut1.Range.Maximum
+                        lblAnalogOut1Value.Text = GaugeAnalogOut1.Range.Maximum
+                    Else
+                        GaugeAnalogOut1.Value = AVCMeasuredData.pidFlow_SashOpenPercent
+                        lblAnalogOut1Value.Text = AVCMeasuredData.pidFlow_SashOpenPercent
+                    End If
+                Case 4 ' Analog Output 1 Displays Actuator Position as a percentage(%)
+                    txtAnalogOut1Source.Text = "VALVE %OPEN" 'Change name on gauge
+                    Label22.Text = "%Open" 'Unit Name
+
+                    'Checks to see if the current psh is greater than gauge max value.  If so, sets psh to gauge max value
+                    If GaugeAnalogOut1.Range.Maximum < AVCMeasuredData.aiPoll4_Scaled Then 'aiPoll4_Scaled = Actuator position
+                        GaugeAnalogOut1.Value = GaugeAnalogOut1.Range.Maximum
+                        lblAnalogOut1Value.Text = GaugeAnalogOut1.Range.Maximum
+                    Else
+                        GaugeAnalogOut1.Value = AVCMeasuredData.aiPoll4_Scaled
+                        lblAnalogOut1Value.Text = AVCMeasuredData.aiPoll4_Scaled
+                    End If
+            End Select
+
+        Catch ex As Exception 'Catches Different Errors and notifies user with possible solutions.
+            If InStr(ex.Message, "A device attached to the system") <> 0 Then
+                ClearTxBuffer()
+                ClearRxBuffer()
+                frmCommunications.SerialPort1.Dispose()
+                frmCommunications.rxBuff = ""
+                frmCommunications.SerialPort1.Close()
+                MsgBox(ex.Message)
+                MsgBox("Insight Must Be Restarted", MsgBoxStyle.Critical)
+                frmCommunications.Close()
+            End If
+            If DebugModeFlag Then
+                tmrUpdateData.Enabled = False
+                MsgBox(ex.Message)
+                MsgBox(ex.StackTrace)
+                tmrUpdateData.Enabled = True
+            End If
+        End Try
+    End Sub
+
+
     Public Sub AnalogOutput2GaugeCode()
         Try
             'Checks for Analog Output Values of 0
-            If Val(VELNOLIAConfiguration.aoScale2_FullScaleOutput) < 1 Then
-                VELNOLIAConfiguration.aoScale2_FullScaleOutput = "1"
+            If Val(AVCConfiguration.aoScale2_FullScaleOutput) < 1 Then
+                AVCConfiguration.aoScale2_FullScaleOutput = "1"
             End If
 
             'Changes the setting stored for the Max Gauge Value for Analog Output 2 based on Settings
-            If VELNOLIAConfiguration.aoDataSource2 = 1 Then
-                GAO2max = ConvertCfmToUiUnits(Val(VELNOLIAConfiguration.aoScale2_FullScaleOutput))
-            ElseIf VELNOLIAConfiguration.aoDataSource2 = 2 Then
-                GAO2max = ConvertFpmToUiVelUnits(Val(VELNOLIAConfiguration.aoScale2_FullScaleOutput))
+            If AVCConfiguration.aoDataSource2 = 1 Then
+                GAO2max = ConvertCfmToUiUnits(Val(AVCConfiguration.aoScale2_FullScaleOutput))
+            ElseIf AVCConfiguration.aoDataSource2 = 2 Then
+                GAO2max = ConvertFpmToUiVelUnits(Val(AVCConfiguration.aoScale2_FullScaleOutput))
             Else
-                GAO2max = Val(VELNOLIAConfiguration.aoScale2_FullScaleOutput)
+                GAO2max = Val(AVCConfiguration.aoScale2_FullScaleOutput)
             End If
             ' The range must be set before the Select Case, because every branch caps its value
             ' against Range.Maximum.
@@ -40,30 +144,30 @@ Partial Public Class frmMainUI
 
             'Changes the name of the Analog Out 2 Gauge and updates it's value based on
             'what setting is selected for the Analog Out 2 source
-            Select Case VELNOLIAConfiguration.aoDataSource2
+            Select Case AVCConfiguration.aoDataSource2
                 Case 0 ' Analog Output 2 Shuts Off Signal
                     txtAnalogOut2Source.Text = "OFF"
                     Label23.Text = "%" 'Unit Name
 
                     'Sets Gauge OFF Value if higher than 0%
-                    If GaugeAnalogOut2.Range.Maximum < VELNOLIAConfiguration.aoOffValue2 Then
+                    If GaugeAnalogOut2.Range.Maximum < AVCConfiguration.aoOffValue2 Then
                         GaugeAnalogOut2.Value = GaugeAnalogOut2.Range.Maximum
                         lblAnalogOut2Value.Text = GaugeAnalogOut2.Range.Maximum
                     Else
-                        GaugeAnalogOut2.Value = VELNOLIAConfiguration.aoOffValue2
-                        lblAnalogOut2Value.Text = VELNOLIAConfiguration.aoOffValue2
+                        GaugeAnalogOut2.Value = AVCConfiguration.aoOffValue2
+                        lblAnalogOut2Value.Text = AVCConfiguration.aoOffValue2
                     End If
                 Case 1 ' Analog Output 2 Displays Flow
                     txtAnalogOut2Source.Text = "MEASURED VOL." 'Change name on gauge
                     Label23.Text = "Vol." 'Unit Name
 
                     'Checks to see if the current flow is greater than gauge max value.  If so, sets flow to gauge max value
-                    If GaugeAnalogOut2.Range.Maximum < ConvertCfmToUiUnits(VELNOLIAMeasuredData.flow) Then
+                    If GaugeAnalogOut2.Range.Maximum < ConvertCfmToUiUnits(AVCMeasuredData.flow) Then
                         GaugeAnalogOut2.Value = GaugeAnalogOut2.Range.Maximum
                         lblAnalogOut2Value.Text = GaugeAnalogOut2.Range.Maximum
                     Else
-                        GaugeAnalogOut2.Value = ConvertCfmToUiUnits(VELNOLIAMeasuredData.flow)
-                        lblAnalogOut2Value.Text = ConvertCfmToUiUnits(VELNOLIAMeasuredData.flow)
+                        GaugeAnalogOut2.Value = ConvertCfmToUiUnits(AVCMeasuredData.flow)
+                        lblAnalogOut2Value.Text = ConvertCfmToUiUnits(AVCMeasuredData.flow)
                     End If
 
                 Case 2
@@ -71,36 +175,36 @@ Partial Public Class frmMainUI
                     Label23.Text = "Vel." 'Unit Name
 
                     'Checks to see if the current flow is greater than gauge max value.  If so, sets flow to gauge max value
-                    If GaugeAnalogOut2.Range.Maximum < ConvertFpmToUiVelUnits(VELNOLIAMeasuredData.pidFlow_fv2) Then
+                    If GaugeAnalogOut2.Range.Maximum < ConvertFpmToUiVelUnits(AVCMeasuredData.pidFlow_fv2) Then
                         GaugeAnalogOut2.Value = GaugeAnalogOut2.Range.Maximum
                         lblAnalogOut2Value.Text = GaugeAnalogOut2.Range.Maximum
                     Else
-                        GaugeAnalogOut2.Value = ConvertFpmToUiVelUnits(VELNOLIAMeasuredData.pidFlow_fv2)
-                        lblAnalogOut2Value.Text = ConvertFpmToUiVelUnits(VELNOLIAMeasuredData.pidFlow_fv2)
+                        GaugeAnalogOut2.Value = ConvertFpmToUiVelUnits(AVCMeasuredData.pidFlow_fv2)
+                        lblAnalogOut2Value.Text = ConvertFpmToUiVelUnits(AVCMeasuredData.pidFlow_fv2)
                     End If
                 Case 3 ' Analog Output 2 Displays Sash Position in inches
                     txtAnalogOut2Source.Text = "SASH %OPEN" 'Change name on gauge
                     Label23.Text = "%Open" 'Unit Name
 
                     'Checks to see if the current psh is greater than gauge max value.  If so, sets psh to gauge max value
-                    If GaugeAnalogOut2.Range.Maximum < VELNOLIAMeasuredData.pidFlow_SashOpenPercent Then
+                    If GaugeAnalogOut2.Range.Maximum < AVCMeasuredData.pidFlow_SashOpenPercent Then
                         GaugeAnalogOut2.Value = GaugeAnalogOut2.Range.Maximum
                         lblAnalogOut2Value.Text = GaugeAnalogOut2.Range.Maximum
                     Else
-                        GaugeAnalogOut2.Value = VELNOLIAMeasuredData.pidFlow_SashOpenPercent
-                        lblAnalogOut2Value.Text = VELNOLIAMeasuredData.pidFlow_SashOpenPercent
+                        GaugeAnalogOut2.Value = AVCMeasuredData.pidFlow_SashOpenPercent
+                        lblAnalogOut2Value.Text = AVCMeasuredData.pidFlow_SashOpenPercent
                     End If
                 Case 4 ' Analog Output 2 Displays Actuator Position as a percentage(%)
                     txtAnalogOut2Source.Text = "VALVE %OPEN" 'Change name on gauge
                     Label23.Text = "%Open" 'Unit Name
 
                     'Checks to see if the current psh is greater than gauge max value.  If so, sets psh to gauge max value
-                    If GaugeAnalogOut2.Range.Maximum < VELNOLIAMeasuredData.aiPoll4_Scaled Then 'aiPoll4_Scaled = Actuator position
+                    If GaugeAnalogOut2.Range.Maximum < AVCMeasuredData.aiPoll4_Scaled Then 'aiPoll4_Scaled = Actuator position
                         GaugeAnalogOut2.Value = GaugeAnalogOut2.Range.Maximum
                         lblAnalogOut2Value.Text = GaugeAnalogOut2.Range.Maximum
                     Else
-                        GaugeAnalogOut2.Value = VELNOLIAMeasuredData.aiPoll4_Scaled
-                        lblAnalogOut2Value.Text = VELNOLIAMeasuredData.aiPoll4_Scaled
+                        GaugeAnalogOut2.Value = AVCMeasuredData.aiPoll4_Scaled
+                        lblAnalogOut2Value.Text = AVCMeasuredData.aiPoll4_Scaled
                     End If
             End Select
 
@@ -172,7 +276,7 @@ Partial Public Class frmMainUI
         For x = 12 To 2 Step -1
             CfmAvgPt(x) = CfmAvgPt(x - 1)
         Next
-        CfmAvgPt(1) = Val(VELNOLIAMeasuredData.flow)
+        CfmAvgPt(1) = Val(AVCMeasuredData.flow)
 
         For x = 1 To 12
             If CfmAvgPt(x) > CfmAvgPtHigh Then CfmAvgPtHigh = CfmAvgPt(x)
@@ -189,7 +293,7 @@ Partial Public Class frmMainUI
 
 #Region "Double Clicks"
 
-    Private Sub Label9_DoubleClick(sender As Object, e As EventArgs) Handles Label9.DoubleClick
+    Private Sub Label9_DoubleClick(sender As Object, e As EventArgs) Handles Label9.DoubleClick, AurflowUnitsToolStripMenuItem.Click
         ShowUiWindow("frmUnitsSelect", 0, 0)
     End Sub
 
@@ -197,11 +301,11 @@ Partial Public Class frmMainUI
         ShowUiWindow("frmUnitsSelect", 0, 0)
     End Sub
 
-    Private Sub lblDisplaySetpoint_DoubleClick(sender As Object, e As EventArgs) Handles lblDisplaySetpoint.DoubleClick
+    Private Sub lblDisplaySetpoint_DoubleClick(sender As Object, e As EventArgs) Handles lblDisplaySetpoint.DoubleClick, GaugeControlSetpoint.DoubleClick, cmdAirflowSetpointSource.Click
         ShowUiWindow("frmSelectSetpointInput", 0, 0)
     End Sub
 
-    Private Sub lblDisplayFVSetpoint_DoubleClick(sender As Object, e As EventArgs) Handles lblDisplayFVSetpoint.DoubleClick
+    Private Sub lblDisplayFVSetpoint_DoubleClick(sender As Object, e As EventArgs) Handles lblDisplayFVSetpoint.DoubleClick, ConfigureControlSetpointsToolStripMenuItem.Click
         ShowUiWindow("frmConfigureControlSetpoints", 0, 0)
     End Sub
 
@@ -283,7 +387,7 @@ Partial Public Class frmMainUI
     End Sub
 
     Private Sub lblHibernateModeActiveWarning_DoubleClick(sender As Object, e As System.EventArgs) Handles lblHibernateModeActiveWarning.DoubleClick
-        If VELNOLIAConfiguration.HibernateMode Then
+        If AVCConfiguration.HibernateMode Then
             MsgBox("Press Purge or Raise Hood Sash to Deactivate Hibername Mode", MsgBoxStyle.OkOnly, "Hibernate Mode Active")
         End If
     End Sub

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Dialog for the controller's flow tuning values. Each text box is filled from
-''' VELNOLIAConfiguration until the user edits it, and edits are sent only by Update Controller.
+''' AVCConfiguration until the user edits it, and edits are sent only by Update Controller.
 ''' </summary>
 Public Class frmPIDControlInput
     ''' <summary>
@@ -57,15 +57,15 @@ Public Class frmPIDControlInput
         frmCommunications.SendMessage("flPid= " & Str(Val(txtPidP.Text) / 100) & "," & _
                                                   Str(Val(txtPidI.Text) / 10000) & "," & _
                                                   txtPidD.Text & "," & _
-                                                  VELNOLIAConfiguration.flPid_A & "," & _
+                                                  AVCConfiguration.flPid_A & "," & _
                                                   Str(Val(txtControlDeadband.Text) / 100) & "," & _
-                                                  VELNOLIAConfiguration.flPid_BACnetPrioLevel & "," & _
+                                                  AVCConfiguration.flPid_BACnetPrioLevel & "," & _
                                                   ConvertUiUnitsToCfm(txtClosedValveMinCfmMinSetpoint.Text) & vbCr)
         ' Limits go out as typed, lower first. The fault deviation and delay are resent unchanged.
         frmCommunications.SendMessage("actLimit=" & txtLowerLimit.Text & "," & _
                                                txtUpperLimit.Text & "," & _
-                                               VELNOLIAConfiguration.actLimit_ActuatorFaultDevPercent & "," & _
-                                               VELNOLIAConfiguration.actLimit_ActuatorFaltInDelay & vbCr)
+                                               AVCConfiguration.actLimit_ActuatorFaultDevPercent & "," & _
+                                               AVCConfiguration.actLimit_ActuatorFaltInDelay & vbCr)
         NeedToCommitToFlash = True
 
         ' Sending ends the edit. The flags are set again so the next refresh shows controller
@@ -182,11 +182,11 @@ Public Class frmPIDControlInput
             Label15.Text = UiUnitsText
 
             ' avSet 3 or 4 locks the setpoint offset box.
-            If VELNOLIAConfiguration.avSet = 4 Then
+            If AVCConfiguration.avSet = 4 Then
                 txtSetpointOffset.Enabled = False
                 txtSetpointOffset.ReadOnly = True
                 txtSetpointOffset.BackColor = Color.Silver
-            ElseIf VELNOLIAConfiguration.avSet = 3 Then
+            ElseIf AVCConfiguration.avSet = 3 Then
                 txtSetpointOffset.Enabled = False
                 txtSetpointOffset.ReadOnly = True
                 txtSetpointOffset.BackColor = Color.Silver
@@ -198,33 +198,33 @@ Public Class frmPIDControlInput
 
             If frmCommunications.SerialPort1.IsOpen = True Then
                 If OkTc(0) = True Then
-                    txtSetpointOffset.Text = ConvertCfmToUiUnits(VELNOLIAConfiguration.cfmBiasSet)
+                    txtSetpointOffset.Text = ConvertCfmToUiUnits(AVCConfiguration.cfmBiasSet)
                     txtSetpointOffset.BackColor = Color.White
                 End If
                 If OkTc(1) = True Then
                     ' The deadband is stored as a fraction, so 0.05 is shown as 5.
-                    txtControlDeadband.Text = Str(Val(VELNOLIAConfiguration.flPid_B) * 100)
+                    txtControlDeadband.Text = Str(Val(AVCConfiguration.flPid_B) * 100)
                     txtControlDeadband.BackColor = Color.White
                 End If
                 If OkTc(2) = True Then
                     ' P is shown ×100, so stored 0.015 shows as 1.5.
-                    txtPidP.Text = Str(Format(Val(VELNOLIAConfiguration.flPid_P) * 100, "#.00"))
+                    txtPidP.Text = Str(Format(Val(AVCConfiguration.flPid_P) * 100, "#.00"))
                     txtPidP.BackColor = Color.White
                 End If
                 If OkTc(3) = True Then
-                    txtPidI.Text = Str(Format(Val(VELNOLIAConfiguration.flPid_I) * 10000, "#.00"))
+                    txtPidI.Text = Str(Format(Val(AVCConfiguration.flPid_I) * 10000, "#.00"))
                     txtPidI.BackColor = Color.White
                 End If
                 If OkTc(5) = True Then
-                    txtUpperLimit.Text = VELNOLIAConfiguration.actLimit_high
+                    txtUpperLimit.Text = AVCConfiguration.actLimit_high
                     txtUpperLimit.BackColor = Color.White
                 End If
                 If OkTc(6) = True Then
-                    txtLowerLimit.Text = VELNOLIAConfiguration.actLimit_lo
+                    txtLowerLimit.Text = AVCConfiguration.actLimit_lo
                     txtLowerLimit.BackColor = Color.White
                 End If
                 If OkTc(7) = True Then
-                    txtClosedValveMinCfmMinSetpoint.Text = ConvertCfmToUiUnits(VELNOLIAConfiguration.flPid_ValveCloseStPt)
+                    txtClosedValveMinCfmMinSetpoint.Text = ConvertCfmToUiUnits(AVCConfiguration.flPid_ValveCloseStPt)
                     txtClosedValveMinCfmMinSetpoint.BackColor = Color.White
                 End If
             End If

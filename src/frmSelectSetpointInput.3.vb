@@ -102,7 +102,26 @@ Partial Public Class frmSelectSetpointInput
     ''' <summary>
     ''' The port check runs before each key, ahead of the KeyPress filter.
     ''' </summary>
-    Private Sub txtMuLow_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMuLow.KeyDown
+    Private Sub txtMuLow_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMuLow.KeyDown, txtAirfoilSlotHeight.KeyDown, txtBACnetDefaultSetpoint.KeyDown, txtBypassSlotHeight.KeyDown, _
+        txtDi00Setpoint.KeyDown, txtDi01Setpoint.KeyDown, txtDi10Setpoint.KeyDown, txtMaxHorzSashHeight.KeyDown, _
+        txtMaxHorzSashWidth.KeyDown, txtMaxVertSashHeight.KeyDown, txtMaxVertSashWidth.KeyDown, txt_vav0_Cfg_cfmAlarm_lower_limit.KeyDown, _
+        txt_vav0_Cfg_cfmAlarm_upper_limit.KeyDown, txt_vav0_Cfg_cfmDevalarm_lower_limit.KeyDown, txt_vav0_Cfg_cfmDevalarm_upper_limit.KeyDown, txt_vav0_Cfg_cfmMaxVol.KeyDown, _
+        txt_vav0_Cfg_cfmMinVol.KeyDown, txt_vav0_Cfg_fvAlarm_lower_limit.KeyDown, txt_vav0_Cfg_fvAlarm_upper_limit.KeyDown, txt_vav0_Cfg_fvdevAlarm_lower_limit.KeyDown, _
+        txt_vav0_Cfg_fvdevAlarm_upper_limit.KeyDown, txt_vav0_Cfg_sashpositionalarm_upper_limit.KeyDown, txt_vav0_cfg_setpoint.KeyDown, txt_vav1_Cfg_cfmAlarm_lower_limit.KeyDown, _
+        txt_vav1_Cfg_cfmAlarm_upper_limit.KeyDown, txt_vav1_Cfg_cfmDevalarm_lower_limit.KeyDown, txt_vav1_Cfg_cfmDevalarm_upper_limit.KeyDown, txt_vav1_Cfg_cfmMaxVol.KeyDown, _
+        txt_vav1_Cfg_cfmMinVol.KeyDown, txt_vav1_Cfg_fvAlarm_lower_limit.KeyDown, txt_vav1_Cfg_fvAlarm_upper_limit.KeyDown, txt_vav1_Cfg_fvdevAlarm_lower_limit.KeyDown, _
+        txt_vav1_Cfg_fvdevAlarm_upper_limit.KeyDown, txt_vav1_Cfg_sashpositionalarm_upper_limit.KeyDown, txt_vav1_cfg_setpoint.KeyDown, txt_vav2_Cfg_cfmAlarm_lower_limit.KeyDown, _
+        txt_vav2_Cfg_cfmAlarm_upper_limit.KeyDown, txt_vav2_Cfg_cfmDevalarm_lower_limit.KeyDown, txt_vav2_Cfg_cfmDevalarm_upper_limit.KeyDown, txt_vav2_Cfg_cfmMaxVol.KeyDown, _
+        txt_vav2_Cfg_cfmMinVol.KeyDown, txt_vav2_Cfg_fvAlarm_lower_limit.KeyDown, txt_vav2_Cfg_fvAlarm_upper_limit.KeyDown, txt_vav2_Cfg_fvdevAlarm_lower_limit.KeyDown, _
+        txt_vav2_Cfg_fvdevAlarm_upper_limit.KeyDown, txt_vav2_Cfg_sashpositionalarm_upper_limit.KeyDown, txt_vav2_cfg_setpoint.KeyDown, txt_vav3_Cfg_cfmAlarm_lower_limit.KeyDown, _
+        txt_vav3_Cfg_cfmAlarm_upper_limit.KeyDown, txt_vav3_Cfg_cfmDevalarm_lower_limit.KeyDown, txt_vav3_Cfg_cfmDevalarm_upper_limit.KeyDown, txt_vav3_Cfg_cfmMaxVol.KeyDown, _
+        txt_vav3_Cfg_cfmMinVol.KeyDown, txt_vav3_Cfg_fvAlarm_lower_limit.KeyDown, txt_vav3_Cfg_fvAlarm_upper_limit.KeyDown, txt_vav3_Cfg_fvdevAlarm_lower_limit.KeyDown, _
+        txt_vav3_Cfg_fvdevAlarm_upper_limit.KeyDown, txt_vav3_Cfg_sashpositionalarm_upper_limit.KeyDown, txt_vav3_cfg_setpoint.KeyDown, txtpurgeCfgPurgeAct.KeyDown, _
+        txtpurgeCfgPurgeCfm.KeyDown, txtvav0123_Cfg_cfmAlarm_enable.KeyDown, txtvav0123_Cfg_cfmAlarm_indelay.KeyDown, txtvav0123_Cfg_cfmAlarm_outdelay.KeyDown, _
+        txtvav0123_Cfg_cfmDevalarm_enable.KeyDown, txtvav0123_Cfg_cfmDevalarm_indelay.KeyDown, txtvav0123_Cfg_cfmDevalarm_outdelay.KeyDown, txtvav0123_Cfg_fvAlarm_enable.KeyDown, _
+        txtvav0123_Cfg_fvAlarm_indelay.KeyDown, txtvav0123_Cfg_fvAlarm_outdelay.KeyDown, txtvav0123_Cfg_fvdevAlarm_enable.KeyDown, txtvav0123_Cfg_fvdevAlarm_indelay.KeyDown, _
+        txtvav0123_Cfg_fvdevAlarm_outdelay.KeyDown, txtvav0123_Cfg_sashpositionalarm_enable.KeyDown, txtvav0123_Cfg_sashpositionalarm_indelay.KeyDown, txtvav0123_Cfg_sashpositionalarm_outdelay.KeyDown, _
+        txtbacDevId.KeyUp
         ' make sure the serial port 1 is still connectged
         TestForSerialPort1Open(sender)
     End Sub

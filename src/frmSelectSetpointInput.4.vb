@@ -4,7 +4,7 @@ Option Explicit On
 Partial Public Class frmSelectSetpointInput
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdUpdateScreen_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdateScreen.Click
+    Private Sub cmdUpdateScreen_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdateScreen.Click, RefreshScreen.Click, Me.Load
         'This button only makes sense when we are reading local data, so
         'make the button disappear because it is no longer active.
         cmdUpdateScreen.Visible = False
@@ -16,7 +16,7 @@ Partial Public Class frmSelectSetpointInput
         FormLoading = False
     End Sub
 
-    Private Sub cmdUpdateControllerAo_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdateControllerAo.Click
+    Private Sub cmdUpdateControllerAo_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdateControllerAo.Click, UpdateController.Click
         Dim SaveDisableFlag As Boolean
         Dim AutoPollFlag As Boolean
 

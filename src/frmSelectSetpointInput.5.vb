@@ -275,59 +275,7 @@ Partial Public Class frmSelectSetpointInput
             cmdUpdateScreen.Visible = False
 
         ElseIf rbFumehoodMode.Checked = True Then
-            ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            ' Write out Fumehood Mode Setpoint Parameters
-            ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            frmCommunications.SendMessage("avSet=3," & AVCConfiguration.avSet_oosMinSashPercent & "," & AVCConfiguration.avSet_oosVolSetpoint & Chr(13))
-            frmCommunications.SendMessage("cfmBiasSet= 0" & Chr(13))   ' CFMs are included at the vav
-            ' The six sash dimensions are divided by 12 before sending, so an entry of 30 goes out
-            ' as 2.5. CDbl throws on empty or non-numeric text. By then avSet=3 and cfmBiasSet
-            ' have already been sent, and nothing after this line runs, including the color reset
-            ' and RefreshScreenData. The Double-to-text conversion follows the current culture, so
-            ' a comma decimal separator would add extra fields to this comma-separated command.
-            frmCommunications.SendMessage("sashDef=" & CDbl(txtMaxVertSashWidth.Text) / 12 & "," & CDbl(txtMaxVertSashHeight.Text) / 12 & "," & CDbl(txtAirfoilSlotHeight.Text) / 12 & "," & CDbl(txtBypassSlotHeight.Text) / 12 & "," & CDbl(txtMaxHorzSashWidth.Text) / 12 & "," & CDbl(txtMaxHorzSashHeight.Text) / 12 & "," & SashModeSelect & "," & AVCConfiguration.sashDefFvOpenAreaAdjust & "," & AVCConfiguration.sashDefSashSensorFaultEnable & "," & AVCConfiguration.sashDefMaxVertOpenRaw & "," & AVCConfiguration.sashDefMinVertOpenRaw & "," & AVCConfiguration.sashDefMaxHorzOpenRaw & "," & AVCConfiguration.sashDefMinHorzOpenRaw & Chr(13))
-            ' Each vav from 0 to 3 gets six commands in the same order: set, cfmalrm, cfmdev,
-            ' fvalrm, fvdev, sashalrm. Delays and enables come from the shared txtvav0123_ boxes
-            ' and the limits from each vav's own boxes. All values go as typed. Every command ends
-            ' with a comma before the carriage return.
-            frmCommunications.SendMessage("vavCfg=0,set," & txt_vav0_cfg_setpoint.Text & "," & txt_vav0_Cfg_cfmMinVol.Text & "," & txt_vav0_Cfg_cfmMaxVol.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=0,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav0_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav0_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=0,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav0_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav0_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=0,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav0_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav0_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=0,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav0_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav0_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & Chr(13))
-            ' The lower sash position limit comes from AVCConfiguration, not from a text box on
-            ' this screen.
-            frmCommunications.SendMessage("vavCfg=0,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & txt_vav0_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & Chr(13))
-
-            frmCommunications.SendMessage("vavCfg=1,set," & txt_vav1_cfg_setpoint.Text & "," & txt_vav1_Cfg_cfmMinVol.Text & "," & txt_vav1_Cfg_cfmMaxVol.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=1,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav1_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav1_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=1,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav1_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav1_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=1,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav1_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav1_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=1,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav1_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav1_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=1,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_lower_limit & "," & txt_vav1_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & Chr(13))
-
-            frmCommunications.SendMessage("vavCfg=2,set," & txt_vav2_cfg_setpoint.Text & "," & txt_vav2_Cfg_cfmMinVol.Text & "," & txt_vav2_Cfg_cfmMaxVol.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=2,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav2_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav2_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=2,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav2_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav2_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=2,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav2_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav2_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=2,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav2_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav2_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=2,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & txt_vav2_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & Chr(13))
-
-            frmCommunications.SendMessage("vavCfg=3,set," & txt_vav3_cfg_setpoint.Text & "," & txt_vav3_Cfg_cfmMinVol.Text & "," & txt_vav3_Cfg_cfmMaxVol.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=3,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav3_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav3_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=3,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav3_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav3_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=3,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav3_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav3_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=3,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav3_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav3_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & Chr(13))
-            frmCommunications.SendMessage("vavCfg=3,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & txt_vav3_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & Chr(13))
-
-            ' The first field is the form variable PurgeCfgHowPurgeTemp; the purge radio buttons
-            ' are not read here. Unlike the other three branches, this one does not call
-            ' Calculate_Sensitivity.
-            frmCommunications.SendMessage("purgeCfg=" & PurgeCfgHowPurgeTemp & "," & txtpurgeCfgPurgeAct.Text & "," & txtpurgeCfgPurgeCfm.Text & "," & Chr(13))
-
-            ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            ' End Fumehood Mode Setpoint Parameters
-            ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+            SendFumeHood(Me, SashModeSelect, PurgeCfgHowPurgeTemp)
 
             ' reset all the name colors
 
@@ -466,6 +414,68 @@ Partial Public Class frmSelectSetpointInput
         '--------------------------------------------------------------------------------------
         RefreshScreenData() ' must be last because it affects the landscape controller
 
+    End Sub
+
+    ''' <summary>
+    ''' Sends the fume hood mode settings from the boxes of f: this form's fume-hood panel, or
+    ''' frmFhmMasterTable's, whose boxes carry the same names. SashModeSelect and
+    ''' PurgeCfgHowPurgeTemp are the codes that the form's sash and purge radio buttons set.
+    ''' </summary>
+    Friend Shared Sub SendFumeHood(ByVal f As Form, ByVal SashModeSelect As String, ByVal PurgeCfgHowPurgeTemp As String)
+        Dim T = Function(Name As String) Box(f, Name).Text
+        ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+        ' Write out Fumehood Mode Setpoint Parameters
+        ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+        frmCommunications.SendMessage("avSet=3," & AVCConfiguration.avSet_oosMinSashPercent & "," & AVCConfiguration.avSet_oosVolSetpoint & Chr(13))
+        frmCommunications.SendMessage("cfmBiasSet= 0" & Chr(13))   ' CFMs are included at the vav
+        ' The six sash dimensions are divided by 12 before sending, so an entry of 30 goes out
+        ' as 2.5. CDbl throws on empty or non-numeric text. By then avSet=3 and cfmBiasSet
+        ' have already been sent, and nothing after this line runs, including the color reset
+        ' and RefreshScreenData. The Double-to-text conversion follows the current culture, so
+        ' a comma decimal separator would add extra fields to this comma-separated command.
+        frmCommunications.SendMessage("sashDef=" & CDbl(T("txtMaxVertSashWidth")) / 12 & "," & CDbl(T("txtMaxVertSashHeight")) / 12 & "," & CDbl(T("txtAirfoilSlotHeight")) / 12 & "," & CDbl(T("txtBypassSlotHeight")) / 12 & "," & CDbl(T("txtMaxHorzSashWidth")) / 12 & "," & CDbl(T("txtMaxHorzSashHeight")) / 12 & "," & SashModeSelect & "," & AVCConfiguration.sashDefFvOpenAreaAdjust & "," & AVCConfiguration.sashDefSashSensorFaultEnable & "," & AVCConfiguration.sashDefMaxVertOpenRaw & "," & AVCConfiguration.sashDefMinVertOpenRaw & "," & AVCConfiguration.sashDefMaxHorzOpenRaw & "," & AVCConfiguration.sashDefMinHorzOpenRaw & Chr(13))
+        ' Each vav from 0 to 3 gets six commands in the same order: set, cfmalrm, cfmdev,
+        ' fvalrm, fvdev, sashalrm. Delays and enables come from the shared txtvav0123_ boxes
+        ' and the limits from each vav's own boxes. All values go as typed. Every command ends
+        ' with a comma before the carriage return.
+        frmCommunications.SendMessage("vavCfg=0,set," & T("txt_vav0_cfg_setpoint") & "," & T("txt_vav0_Cfg_cfmMinVol") & "," & T("txt_vav0_Cfg_cfmMaxVol") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=0,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav0_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav0_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=0,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav0_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav0_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=0,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav0_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav0_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=0,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav0_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav0_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
+        ' The lower sash position limit comes from AVCConfiguration, not from a text box on
+        ' this screen.
+        frmCommunications.SendMessage("vavCfg=0,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav0_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
+
+        frmCommunications.SendMessage("vavCfg=1,set," & T("txt_vav1_cfg_setpoint") & "," & T("txt_vav1_Cfg_cfmMinVol") & "," & T("txt_vav1_Cfg_cfmMaxVol") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=1,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav1_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav1_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=1,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav1_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav1_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=1,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav1_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav1_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=1,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav1_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav1_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=1,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav1_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
+
+        frmCommunications.SendMessage("vavCfg=2,set," & T("txt_vav2_cfg_setpoint") & "," & T("txt_vav2_Cfg_cfmMinVol") & "," & T("txt_vav2_Cfg_cfmMaxVol") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=2,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav2_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav2_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=2,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav2_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav2_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=2,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav2_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav2_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=2,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav2_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav2_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=2,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav2_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav2_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
+
+        frmCommunications.SendMessage("vavCfg=3,set," & T("txt_vav3_cfg_setpoint") & "," & T("txt_vav3_Cfg_cfmMinVol") & "," & T("txt_vav3_Cfg_cfmMaxVol") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=3,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav3_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav3_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=3,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav3_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav3_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=3,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav3_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav3_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=3,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav3_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav3_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
+        frmCommunications.SendMessage("vavCfg=3,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav3_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav3_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
+
+        ' The first field is PurgeCfgHowPurgeTemp, which the form's purge radio buttons set;
+        ' they are not read here. Unlike UpdateControllerAo's other three branches, the fume
+        ' hood branch does not call Calculate_Sensitivity.
+        frmCommunications.SendMessage("purgeCfg=" & PurgeCfgHowPurgeTemp & "," & T("txtpurgeCfgPurgeAct") & "," & T("txtpurgeCfgPurgeCfm") & "," & Chr(13))
+
+        ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+        ' End Fumehood Mode Setpoint Parameters
+        ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     End Sub
 
 

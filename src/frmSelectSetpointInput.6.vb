@@ -5,11 +5,13 @@ Partial Class frmSelectSetpointInput
     ''' All three KeyPress handlers pass this same constant, so changing it changes every field at
     ''' once.
     ''' </summary>
-    Private Sub txtDi01Setpoint_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDi01Setpoint.KeyPress
+    Private Sub txtDi01Setpoint_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDi01Setpoint.KeyPress, _
+        txtBACnetDefaultSetpoint.KeyPress, txtDi00Setpoint.KeyPress, txtDi10Setpoint.KeyPress
         Call KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
-    Private Sub txtDi01Setpoint_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDi01Setpoint.TextChanged
+    Private Sub txtDi01Setpoint_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDi01Setpoint.TextChanged, _
+        txtBACnetDefaultSetpoint.TextChanged, txtDi00Setpoint.TextChanged, txtDi10Setpoint.TextChanged, txtbacDevId.TextChanged, CmboUnits.SelectedIndexChanged
 
 
     End Sub

@@ -67,11 +67,11 @@ Public Class frmUnitsSelect
             ' Val gives 0 for non-numeric text, which selects the first item. A value outside the
             ' item count throws. The display volume combo holds three items and the display
             ' velocity combo holds two.
-            cmboBacNetUnits.SelectedIndex = CInt(Val(VELNOLIAConfiguration.flUnits1))
-            cmboBacNetVelocityUnits.SelectedIndex = CInt(Val(VELNOLIAConfiguration.velUnits1))
+            cmboBacNetUnits.SelectedIndex = CInt(Val(AVCConfiguration.flUnits1))
+            cmboBacNetVelocityUnits.SelectedIndex = CInt(Val(AVCConfiguration.velUnits1))
 
-            cmboAfcVolumeUnits.SelectedIndex = CInt(Val(VELNOLIAConfiguration.flUnits1Display))
-            cmboAfcVelocityUnits.SelectedIndex = CInt(Val(VELNOLIAConfiguration.velUnits1Display))
+            cmboAfcVolumeUnits.SelectedIndex = CInt(Val(AVCConfiguration.flUnits1Display))
+            cmboAfcVelocityUnits.SelectedIndex = CInt(Val(AVCConfiguration.velUnits1Display))
 
         Else : AutopollEnable = False
 

@@ -57,8 +57,8 @@ Public Class frmVelAdjust
             Case 3
                 lblActiveVelStpt.Text = ConvertFpmToUiVelUnits(AVCConfiguration.vav3_Cfg_setpoint)
         End Select
-        lblCfmAlrmStatus.Text = AVCMeasuredData.cfmAlrm_status
-        lblDevAlrmStatus.Text = AVCMeasuredData.devAlrm_status
+        lblCfmAlrmStatus.Text = AVCConfiguration.cfmAlrm_status
+        lblDevAlrmStatus.Text = AVCConfiguration.devAlrm_status
         lblAoPoll1.Text = AVCMeasuredData.aoPoll1
         lblAoPoll2.Text = AVCMeasuredData.aoPoll2
         lblAoPoll3.Text = AVCMeasuredData.aoPoll3

@@ -1,0 +1,6 @@
+''' <summary>
+''' Only the window and the controls its callers set: its screen is not in this commit.
+''' </summary>
+Public Class frmAoConfig
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Only the window that ShowUiWindow opens: its screen is not in this commit.
+''' </summary>
+Public Class frmDisplayAndIoFilters
+
+End Class
