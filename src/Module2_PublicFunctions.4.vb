@@ -50,7 +50,7 @@ Partial Module Module2_PublicFunctions
         ' The initial directory above is StartupPath joined directly to ReadInitialDirectory, so
         ' that argument needs its own leading backslash, e.g. "\Configs" gives "<startup
         ' folder>\Configs". The filter holds two description|pattern pairs.
-        frmSystem.OpenFileDialog1.Filter = "*.velnolia|*.velnolia|*.*|*.*"
+        frmSystem.OpenFileDialog1.Filter = "*.avc|*.avc|*.*|*.*"
         ' Clearing FileName makes a cancelled dialog leave it blank, which the check below treats
         ' as no file chosen.
         frmSystem.OpenFileDialog1.FileName = ""

@@ -19,13 +19,12 @@ Partial Public Class frmCommunications
     Public BackDoorInitilized As Boolean
 
     Private Sub frmCommunications_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Counter = 0
         cmboCommPortSelect.Items.AddRange(SerialPort.GetPortNames())
         CommTiming_Changed(sender, e)
         ToolStripTextBox1.Text = tmrPollConfigData.Interval
         ToolStripTextBox2.Text = tmrPollMeasuredData.Interval
         tmrBurnFlash.Enabled = True
-        Me.Size = Me.MinimumSize
+        Me.ClientSize = New Size(cmdConnection.Right + 12, pnlShowAll1.Top)
     End Sub
 
     ''' <summary>
@@ -55,7 +54,8 @@ Partial Public Class frmCommunications
     ''' raises DataReceived) both come here on the UI thread. Each CR-ended line is parsed.
     ''' </summary>
     Private Sub ReceiveData()
-        If SerialPort1.IsOpen = False Then Exit Sub
+        ' Mono's ReadExisting waits for a byte when none is there.
+        If SerialPort1.IsOpen = False OrElse SerialPort1.BytesToRead = 0 Then Exit Sub
         Dim Lines() As String = Split(rxLine & SerialPort1.ReadExisting(), vbCr)
         rxLine = Lines(UBound(Lines))
         For i = 0 To UBound(Lines) - 1
@@ -271,7 +271,7 @@ Partial Public Class frmCommunications
         pnlShowAll1.Visible = Not pnlShowAll1.Visible
         pnlShowAll2.Visible = pnlShowAll1.Visible
         MenuStrip1.Visible = pnlShowAll1.Visible
-        If pnlShowAll1.Visible Then Me.Size = Me.MaximumSize Else Me.Size = Me.MinimumSize
+        If pnlShowAll1.Visible Then Me.ClientSize = New Size(pnlShowAll1.Right, pnlShowAll1.Bottom) Else Me.ClientSize = New Size(cmdConnection.Right + 12, pnlShowAll1.Top)
     End Sub
 
     Private Sub lblTogglePassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTogglePassword.Click

@@ -14,8 +14,8 @@ Public Class frmSelectFormToDisplay
 
     Private Sub cmdDisplayfrmAirflow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDisplayfrmAirflow.Click
         ' This refers to the Visual Basic default instance, created on first use. It is the only
-        ' screen this menu changes before showing it.
-        frmAirflow.Enabled = False
+        ' screen this menu changes before showing it: its settings panel is shown read only.
+        frmAirflow.pnlEnable.Enabled = False
         ShowUiWindow("frmAirflow", 0, 0)
     End Sub
 

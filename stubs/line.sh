@@ -1,8 +1,9 @@
 #!/bin/bash
 # Stand-in for the controller's serial line: a socat pseudo-terminal pair, one end at /dev/ttyUSB0
 # (where Mono's SerialPort.GetPortNames looks; $LINE_PORT, with its own $TMPDIR, when several runs
-# share a machine), the stand-in controller (stubs/controller) on the other end. Also makes the run-time MONO_CONFIG that lets Mono's SerialPort open a
-# pseudo-terminal and maps "kernel32" to the ini-file stand-in (stubs/kernel32/ini.c).
+# share a machine), the stand-in controller (stubs/controller) on the other end. Also makes the
+# run-time MONO_CONFIG that lets Mono's SerialPort open a pseudo-terminal and maps "kernel32" to
+# the ini-file stand-in (stubs/kernel32/ini.c).
 #   bash stubs/line.sh                (re)starts the line and the stand-in, says which port to pick
 #   bash stubs/line.sh --mono-config  builds the ini library, writes the MONO_CONFIG, prints its path
 #   bash stubs/line.sh --stop         stops the line and the stand-in

@@ -55,6 +55,11 @@ Module Ui
         Loop While Now < until
     End Sub
 
+    ''' <summary>Raises a control's event (KeyPress, KeyDown, Leave ...) as the user's key or click would.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
     Private Sub DialogTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles DialogTimer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal Then
