@@ -179,6 +179,10 @@ Namespace NationalInstruments.UI
       If History.Count > HistoryCapacity Then History.RemoveAt(0)
       Changed()
     End Sub
+
+    Public Function GetYData() As Double()
+      Return History.ToArray()
+    End Function
   End Class
 
   Friend Module Scales
