@@ -76,9 +76,9 @@ Public Class CommunicationsTests
                    Dim TxLog As String = Path.Combine(Path.GetTempPath(), "tx" & Now.Ticks & ".log")
                    frmCommunications.SaveFileDialog1.FileName = TxLog
                    ' Mono's file dialog gives OK only through its own Save button: Ui's answer is
-                   ' held off and the button pressed.
+                   ' held off and the button pressed once the dialog has filled its list.
                    Ui.Answer = DialogResult.None
-                   Dim Saver As New Timer With {.Interval = 50, .Enabled = True}
+                   Dim Saver As New Timer With {.Interval = 500, .Enabled = True}
                    AddHandler Saver.Tick, Sub() Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)?.AcceptButton?.PerformClick()
                    frmCommunications.chkLogTxDataPackets.Checked = True
                    Saver.Dispose()
