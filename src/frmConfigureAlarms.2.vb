@@ -307,16 +307,4 @@ Partial Public Class frmConfigureAlarms
                "It clears after the Alarm Out_Delay.", MsgBoxStyle.Information, "Energy Conservation")
     End Sub
 
-    ''' <summary>
-    ''' Nothing on the screen follows these: edits are marked by KeyDown and Click, and the
-    ''' LED colour is only sent.
-    ''' </summary>
-    Private Sub txt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-        txtEnrgConsAlrmInDelay.TextChanged, txtEnrgConsAlrmOutDelay.TextChanged, txtEnrgConsAlrmSashMax.TextChanged, _
-        txt_vav0_Cfg_cfmDevalarm_upper_limit.TextChanged, txt_vav0_Cfg_fvdevAlarm_upper_limit.TextChanged, txt_vav1_Cfg_cfmDevalarm_upper_limit.TextChanged, txt_vav1_Cfg_fvdevAlarm_upper_limit.TextChanged, _
-        txt_vav2_Cfg_cfmDevalarm_upper_limit.TextChanged, txt_vav2_Cfg_fvdevAlarm_upper_limit.TextChanged, txt_vav3_Cfg_cfmDevalarm_upper_limit.TextChanged, txt_vav3_Cfg_fvdevAlarm_upper_limit.TextChanged, _
-        txtMinVolAndFvStptDevPercent.KeyUp, txtMinVolHighFvAlarmBypassInDelay.KeyUp, txtActuatorFaultDev.LostFocus, chkSashClosedLedColor.CheckedChanged
-
-    End Sub
-
 End Class

@@ -31,8 +31,6 @@ Public Class SelectSetpointInputTests
     <Fact>
     Public Sub AValveSizeFillsTheScalingBoxesAndTheSensitivity()
         Ui.Run(Sub()
-                   ' xunit runs a shadow copy of the program: its data file goes beside it, as it ships
-                   IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Default Settings.ini"), IO.Path.Combine(My.Application.Info.DirectoryPath, "Default Settings.ini"), True)
                    ShowUiWindow("frmSelectSetpointInput", 0, 0)
                    With frmSelectSetpointInput
                        .cmboValveSize.SelectedIndex = 3 ' 12" = 0,10,150,2000 in Default Settings.ini
