@@ -331,12 +331,7 @@ Partial Public Class frmMainUI
     ''' Only digits, Enter (13) and Backspace (8) are accepted, as in frmPIDControlInput.
     ''' </summary>
     Private Sub txtControlDeadband_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtControlDeadband.KeyPress, txtPidD.KeyPress
-        If Not Asc(e.KeyChar) = 13 And Not Asc(e.KeyChar) = 8 Then
-            If Not IsNumeric(e.KeyChar) Then
-                Beep()
-                e.Handled = True
-            End If
-        End If
+        KeyPressService(sender, e, "0123456789")
     End Sub
 
     ' Leaving a box lets the tick refresh it again: flag 1 is the deadband's, 4 the D term's.
@@ -349,9 +344,6 @@ Partial Public Class frmMainUI
         tmrUpdateData_Tick(sender, e)
     End Sub
 
-    ' The tick that writes the source also redraws what depends on it.
-    Private Sub lblSetpointSource_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSetpointSource.TextChanged
-    End Sub
 #End Region
 
 End Class
