@@ -293,10 +293,6 @@ Partial Public Class frmCommunications
         End If
     End Sub
 
-    Private Sub txtPassword_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPassword.TextChanged
-        ' No password is known to this program: the service gates above stay False.
-    End Sub
-
     Private Sub LockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockToolStripMenuItem.Click
         LockToolStripMenuItem.Checked = Not LockToolStripMenuItem.Checked
     End Sub
