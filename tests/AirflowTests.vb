@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' frmAirflow (Airflow Calibration, from the dashboard) against the stand-in controller.
 ''' </summary>
@@ -11,7 +9,7 @@ Public Class AirflowTests
     ''' </summary>
     Private Shared Sub Open()
         ShowUiWindow("frmAirflow", 2, 0)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frmAirflow, {EventArgs.Empty})
+        Raise(frmAirflow, "Activated", EventArgs.Empty)
     End Sub
 
     <Fact>

@@ -1,15 +1,8 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The dashboard (frmMainUI) against the stand-in controller, its menus, its gauge panels and
 ''' its band colours.
 ''' </summary>
 Public Class MainUITests
-
-    ' Raises a control's event as a user would, through its protected On... method.
-    Private Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     <Fact>
     Public Sub DashboardShowsAndFollowsTheController()
@@ -116,18 +109,18 @@ Public Class MainUITests
                    Dim p As Panel = f.PanelValvePosition
                    Dim home As Point = p.Location
 
-                   Raise(f.MoveValvePositionGauge, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 2, 2, 0))
-                   Raise(f.MoveValvePositionGauge, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 12, 7, 0))
-                   Raise(f.MoveValvePositionGauge, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 0, 12, 7, 0))
+                   Raise(f.MoveValvePositionGauge, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 2, 2, 0))
+                   Raise(f.MoveValvePositionGauge, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 12, 7, 0))
+                   Raise(f.MoveValvePositionGauge, "MouseUp", New MouseEventArgs(MouseButtons.Left, 0, 12, 7, 0))
                    Assert.Equal(home + New Size(10, 5), p.Location)
 
-                   Raise(f.CloseValvePositionGauge, "OnClick", EventArgs.Empty)
+                   Raise(f.CloseValvePositionGauge, "Click", EventArgs.Empty)
                    Ui.Pump(700)
                    Assert.False(p.Visible)
                    Assert.True(f.RecalGauges.Visible)
 
                    ' RecalGauges brings it back where it was moved; Reset Dashboard puts it home.
-                   Raise(f.RecalGauges, "OnClick", EventArgs.Empty)
+                   Raise(f.RecalGauges, "Click", EventArgs.Empty)
                    Ui.Pump(700)
                    Assert.True(p.Visible)
                    Assert.False(f.RecalGauges.Visible)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' System Utilities, the adjust and control windows, units and the data file utility, each doing
 ''' its job through its own buttons against the stand-in controller.
@@ -7,11 +5,6 @@ Imports System.Reflection
 Public Class WindowsTests
 
     ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "WindowsTests")).FullName
-
-    ' Raises a control's event as a user would, through its protected On... method.
-    Private Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     ''' <summary>
     ''' Runs job while the top modal window is answered every 50 ms: a file dialog gets the next
@@ -189,9 +182,9 @@ Public Class WindowsTests
                    Try
                        ' The program's own units, LPS: full scale 1500 cfm shows as 707.88.
                        f.cmboUiUnits.SelectedIndex = 4
-                       Raise(f.cmboUiUnits, "OnSelectionChangeCommitted", EventArgs.Empty)
+                       Raise(f.cmboUiUnits, "SelectionChangeCommitted", EventArgs.Empty)
                        f.CmboVelUnits.SelectedIndex = 2
-                       Raise(f.CmboVelUnits, "OnSelectionChangeCommitted", EventArgs.Empty)
+                       Raise(f.CmboVelUnits, "SelectionChangeCommitted", EventArgs.Empty)
                        ShowUiWindow("frmCfmAdjust", 0, 0)
                        Assert.Equal("707.88", frmCfmAdjust.lblFullScaleCfm.Text)
                        Assert.Equal("LPS", frmCfmAdjust.Label29.Text)
@@ -200,14 +193,14 @@ Public Class WindowsTests
 
                        ' The controller's display units go to the controller.
                        f.cmboAfcVolumeUnits.SelectedIndex = 2
-                       Raise(f.cmboAfcVolumeUnits, "OnSelectionChangeCommitted", EventArgs.Empty)
+                       Raise(f.cmboAfcVolumeUnits, "SelectionChangeCommitted", EventArgs.Empty)
                        f.cmdUpdateController.PerformClick()
                        Assert.Equal("flUnits=0,0,2,0", Controller.Query("flUnits="))
                    Finally
                        f.cmboUiUnits.SelectedIndex = 0
-                       Raise(f.cmboUiUnits, "OnSelectionChangeCommitted", EventArgs.Empty)
+                       Raise(f.cmboUiUnits, "SelectionChangeCommitted", EventArgs.Empty)
                        f.CmboVelUnits.SelectedIndex = 0
-                       Raise(f.CmboVelUnits, "OnSelectionChangeCommitted", EventArgs.Empty)
+                       Raise(f.CmboVelUnits, "SelectionChangeCommitted", EventArgs.Empty)
                        f.Close()
                        Controller.Reset()
                    End Try
@@ -225,7 +218,7 @@ Public Class WindowsTests
                    ShowUiWindow("frmCfmAdjust", 0, 0)
                    Dim f As frmCfmAdjust = frmCfmAdjust
                    f.txtCfmAdjust.Text = "5"
-                   Raise(f.txtCfmAdjust, "OnKeyDown", New KeyEventArgs(Keys.D5))
+                   Raise(f.txtCfmAdjust, "KeyDown", New KeyEventArgs(Keys.D5))
                    f.cmdUpdateController.PerformClick()
                    Assert.Equal("adjCfm=.05,0", Controller.Query("adjCfm="))
                    Assert.Equal("maxCfm=1600,1600", Controller.Query("maxCfm="))
@@ -245,11 +238,11 @@ Public Class WindowsTests
                    ' Shown x100: P 0.5 as 50.
                    Assert.Equal(" 50", f.txtPidP.Text)
                    f.txtPidP.Text = "80"
-                   Raise(f.txtPidP, "OnKeyDown", New KeyEventArgs(Keys.D8))
+                   Raise(f.txtPidP, "KeyDown", New KeyEventArgs(Keys.D8))
                    f.txtControlDeadband.Text = "3"
-                   Raise(f.txtControlDeadband, "OnKeyDown", New KeyEventArgs(Keys.D3))
+                   Raise(f.txtControlDeadband, "KeyDown", New KeyEventArgs(Keys.D3))
                    f.txtUpperLimit.Text = "90"
-                   Raise(f.txtUpperLimit, "OnKeyDown", New KeyEventArgs(Keys.D9))
+                   Raise(f.txtUpperLimit, "KeyDown", New KeyEventArgs(Keys.D9))
                    f.cmdUpdateController.PerformClick()
                    Assert.Equal("flPid=.8,.2,0,1,.03,16,50", Controller.Query("flPid="))
                    Assert.Equal("actLimit=2,90,10,30", Controller.Query("actLimit="))
@@ -279,7 +272,7 @@ Public Class WindowsTests
                                                ' Activated (which Xvfb, without a window manager, never raises) starts the
                                                ' window's poll; START is enabled once the sash is over 30 % open.
                                                Ui.Answer = DialogResult.None
-                                               Raise(f, "OnActivated", EventArgs.Empty)
+                                               Raise(f, "Activated", EventArgs.Empty)
                                                Ui.Pump(1500)
                                                ' The airflow alarm's status, kept with the configuration.
                                                Assert.Equal("1", f.lblCfmAlrmStatus.Text)
@@ -287,7 +280,7 @@ Public Class WindowsTests
                                                f.cmdEnd.PerformClick()
                                                Assert.Equal("100", f.txtDisplayedFv.Text)
                                                f.txtMeasuredFv.Text = "90"
-                                               Raise(f.txtMeasuredFv, "OnKeyUp", New KeyEventArgs(Keys.D0))
+                                               Raise(f.txtMeasuredFv, "KeyUp", New KeyEventArgs(Keys.D0))
                                                ' 10 % low on a 5 x 2.5 ft sash half open: offset 0.1 x 6.25.
                                                Assert.Equal("0.625", f.txtVelocityAdjust.Text)
                                                Ui.Answer = DialogResult.Yes
