@@ -70,6 +70,17 @@ Partial Module Module2_PublicFunctions
         End If
     End Sub
 
+    ''' <summary>
+    ''' Puts back every control in Parent that TestForSerialPort1Open marked yellow: boxes white,
+    ''' check boxes and radio buttons clear.
+    ''' </summary>
+    Public Sub ClearEditMarks(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            If c.BackColor = Color.Yellow Then c.BackColor = If(TypeOf c Is ButtonBase, Color.Transparent, Color.White)
+            ClearEditMarks(c)
+        Next
+    End Sub
+
     Public Sub Exit_Program()
         Dim Exit_ProgramResult As Integer
 

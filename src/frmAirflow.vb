@@ -134,7 +134,7 @@ Partial Public Class frmAirflow
                 pnlValve2.Visible = Val(.actCh) > 2
                 txtAvcFullScale.Text = Val(.maxCfm1) + If(pnlValve2.Visible, Val(.maxCfm2), 0)
             End With
-            WhiteBoxes(Me)
+            ClearEditMarks(Me)
             cmdUpdateScreen.Visible = False
             cmdUpdateControllerView.Visible = False
             UpdateController.Visible = False
@@ -142,14 +142,6 @@ Partial Public Class frmAirflow
         Else
             AutopollEnable = False
         End If
-    End Sub
-
-    ' Edited (yellow) boxes in c and the panels inside it turn white again.
-    Private Sub WhiteBoxes(ByVal c As Control)
-        For Each b As Control In c.Controls
-            If b.BackColor = Color.Yellow Then b.BackColor = Color.White
-            WhiteBoxes(b)
-        Next
     End Sub
 
     ''' <summary>

@@ -105,16 +105,6 @@ Partial Public Class frmConfigureAlarms
     End Sub
 
     ''' <summary>
-    ''' Puts back every control an edit turned yellow: boxes white, check boxes clear.
-    ''' </summary>
-    Private Sub ClearEditMarks(ByVal Parent As Control)
-        For Each c As Control In Parent.Controls
-            If c.BackColor = Color.Yellow Then c.BackColor = If(TypeOf c Is CheckBox, Color.Transparent, Color.White)
-            ClearEditMarks(c)
-        Next
-    End Sub
-
-    ''' <summary>
     ''' Sends the screen to the controller behind the firmware levels at which the controller
     ''' reads these keys, then shows the controller's replies. Fields this screen does not show
     ''' go back as ParsesData stored them. A disabled actuator fault, re-beep or face velocity

@@ -15,7 +15,7 @@ Partial Public Class frmFhmMasterTable
         FormLoading = True
         frmSelectSetpointInput.RefreshFumeHood(Me, SashModeSelect, PurgeCfgHowPurgeTemp)
         FormLoading = False
-        frmSelectSetpointInput.ResetColors(Me)
+        ClearEditMarks(Me)
 
         cmdUpdateScreen.Visible = False
         cmdUpdateControllerAo.Visible = False

@@ -66,7 +66,7 @@ Partial Public Class frmSelectSetpointInput
         RefreshFumeHood(Me, SashModeSelect, PurgeCfgHowPurgeTemp)
 
         FormLoading = False
-        ResetColors(Me)
+        ClearEditMarks(Me)
         Calculate_Sensitivity()
     End Sub
 
@@ -232,17 +232,6 @@ Partial Public Class frmSelectSetpointInput
             Box(f, "txtpurgeCfgPurgeAct").Enabled = Code = 1
             Box(f, "txtpurgeCfgPurgeCfm").Enabled = Code = 2
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Puts back what TestForSerialPort1Open marked yellow in c and everything inside it: boxes
-    ''' to white and radio buttons to transparent, as UpdateControllerAo's colour resets do.
-    ''' </summary>
-    Friend Shared Sub ResetColors(ByVal c As Control)
-        For Each x As Control In c.Controls
-            If x.BackColor = Color.Yellow Then x.BackColor = If(TypeOf x Is RadioButton, Color.Transparent, Color.White)
-            ResetColors(x)
-        Next
     End Sub
 
 End Class
