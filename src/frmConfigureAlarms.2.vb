@@ -8,64 +8,9 @@ Partial Public Class frmConfigureAlarms
     ''' own: each counts as enabled while its deviation, interval or delay is above zero.
     ''' </summary>
     Friend Sub RefreshScreenData()
-        txt_vav0_Cfg_cfmAlarm_lower_limit.Text = AVCConfiguration.vav0_Cfg_cfmAlarm_lower_limit
-        txt_vav0_Cfg_cfmAlarm_upper_limit.Text = AVCConfiguration.vav0_Cfg_cfmAlarm_upper_limit
-        txt_vav0_Cfg_cfmDevalarm_lower_limit.Text = AVCConfiguration.vav0_Cfg_cfmDevalarm_lower_limit
-        txt_vav0_Cfg_cfmDevalarm_upper_limit.Text = AVCConfiguration.vav0_Cfg_cfmDevalarm_upper_limit
-        txt_vav0_Cfg_fvAlarm_lower_limit.Text = AVCConfiguration.vav0_Cfg_fvAlarm_lower_limit
-        txt_vav0_Cfg_fvAlarm_upper_limit.Text = AVCConfiguration.vav0_Cfg_fvAlarm_upper_limit
-        txt_vav0_Cfg_fvdevAlarm_lower_limit.Text = AVCConfiguration.vav0_Cfg_fvdevAlarm_lower_limit
-        txt_vav0_Cfg_fvdevAlarm_upper_limit.Text = AVCConfiguration.vav0_Cfg_fvdevAlarm_upper_limit
-        txt_vav0_Cfg_sashpositionalarm_upper_limit.Text = AVCConfiguration.vav0_Cfg_sashpositionalarm_upper_limit
-
-        txt_vav1_Cfg_cfmAlarm_lower_limit.Text = AVCConfiguration.vav1_Cfg_cfmAlarm_lower_limit
-        txt_vav1_Cfg_cfmAlarm_upper_limit.Text = AVCConfiguration.vav1_Cfg_cfmAlarm_upper_limit
-        txt_vav1_Cfg_cfmDevalarm_lower_limit.Text = AVCConfiguration.vav1_Cfg_cfmDevalarm_lower_limit
-        txt_vav1_Cfg_cfmDevalarm_upper_limit.Text = AVCConfiguration.vav1_Cfg_cfmDevalarm_upper_limit
-        txt_vav1_Cfg_fvAlarm_lower_limit.Text = AVCConfiguration.vav1_Cfg_fvAlarm_lower_limit
-        txt_vav1_Cfg_fvAlarm_upper_limit.Text = AVCConfiguration.vav1_Cfg_fvAlarm_upper_limit
-        txt_vav1_Cfg_fvdevAlarm_lower_limit.Text = AVCConfiguration.vav1_Cfg_fvdevAlarm_lower_limit
-        txt_vav1_Cfg_fvdevAlarm_upper_limit.Text = AVCConfiguration.vav1_Cfg_fvdevAlarm_upper_limit
-        txt_vav1_Cfg_sashpositionalarm_upper_limit.Text = AVCConfiguration.vav1_Cfg_sashpositionalarm_upper_limit
-
-        txt_vav2_Cfg_cfmAlarm_lower_limit.Text = AVCConfiguration.vav2_Cfg_cfmAlarm_lower_limit
-        txt_vav2_Cfg_cfmAlarm_upper_limit.Text = AVCConfiguration.vav2_Cfg_cfmAlarm_upper_limit
-        txt_vav2_Cfg_cfmDevalarm_lower_limit.Text = AVCConfiguration.vav2_Cfg_cfmDevalarm_lower_limit
-        txt_vav2_Cfg_cfmDevalarm_upper_limit.Text = AVCConfiguration.vav2_Cfg_cfmDevalarm_upper_limit
-        txt_vav2_Cfg_fvAlarm_lower_limit.Text = AVCConfiguration.vav2_Cfg_fvAlarm_lower_limit
-        txt_vav2_Cfg_fvAlarm_upper_limit.Text = AVCConfiguration.vav2_Cfg_fvAlarm_upper_limit
-        txt_vav2_Cfg_fvdevAlarm_lower_limit.Text = AVCConfiguration.vav2_Cfg_fvdevAlarm_lower_limit
-        txt_vav2_Cfg_fvdevAlarm_upper_limit.Text = AVCConfiguration.vav2_Cfg_fvdevAlarm_upper_limit
-        txt_vav2_Cfg_sashpositionalarm_upper_limit.Text = AVCConfiguration.vav2_Cfg_sashpositionalarm_upper_limit
-
-        txt_vav3_Cfg_cfmAlarm_lower_limit.Text = AVCConfiguration.vav3_Cfg_cfmAlarm_lower_limit
-        txt_vav3_Cfg_cfmAlarm_upper_limit.Text = AVCConfiguration.vav3_Cfg_cfmAlarm_upper_limit
-        txt_vav3_Cfg_cfmDevalarm_lower_limit.Text = AVCConfiguration.vav3_Cfg_cfmDevalarm_lower_limit
-        txt_vav3_Cfg_cfmDevalarm_upper_limit.Text = AVCConfiguration.vav3_Cfg_cfmDevalarm_upper_limit
-        txt_vav3_Cfg_fvAlarm_lower_limit.Text = AVCConfiguration.vav3_Cfg_fvAlarm_lower_limit
-        txt_vav3_Cfg_fvAlarm_upper_limit.Text = AVCConfiguration.vav3_Cfg_fvAlarm_upper_limit
-        txt_vav3_Cfg_fvdevAlarm_lower_limit.Text = AVCConfiguration.vav3_Cfg_fvdevAlarm_lower_limit
-        txt_vav3_Cfg_fvdevAlarm_upper_limit.Text = AVCConfiguration.vav3_Cfg_fvdevAlarm_upper_limit
-        txt_vav3_Cfg_sashpositionalarm_upper_limit.Text = AVCConfiguration.vav3_Cfg_sashpositionalarm_upper_limit
-
-        txtvav0123_Cfg_cfmAlarm_indelay.Text = AVCConfiguration.vav0_Cfg_cfmAlarm_indelay
-        txtvav0123_Cfg_cfmAlarm_outdelay.Text = AVCConfiguration.vav0_Cfg_cfmAlarm_outdelay
-        txtvav0123_Cfg_cfmDevalarm_indelay.Text = AVCConfiguration.vav0_Cfg_cfmDevalarm_indelay
-        txtvav0123_Cfg_cfmDevalarm_outdelay.Text = AVCConfiguration.vav0_Cfg_cfmDevalarm_outdelay
-        txtvav0123_Cfg_fvAlarm_indelay.Text = AVCConfiguration.vav0_Cfg_fvAlarm_indelay
-        txtvav0123_Cfg_fvAlarm_outdelay.Text = AVCConfiguration.vav0_Cfg_fvAlarm_outdelay
-        txtvav0123_Cfg_fvdevAlarm_indelay.Text = AVCConfiguration.vav0_Cfg_fvdevAlarm_indelay
-        txtvav0123_Cfg_fvdevAlarm_outdelay.Text = AVCConfiguration.vav0_Cfg_fvdevAlarm_outdelay
-        txtvav0123_Cfg_sashpositionalarm_indelay.Text = AVCConfiguration.vav0_Cfg_sashpositionalarm_indelay
-        txtvav0123_Cfg_sashpositionalarm_outdelay.Text = AVCConfiguration.vav0_Cfg_sashpositionalarm_outdelay
-
         ' The hidden enable boxes are filled first; a check box that changes then rewrites its box
         ' as "1" or "0" and enables or disables the limits beside it.
-        txtvav0123_Cfg_cfmAlarm_enable.Text = AVCConfiguration.vav0_Cfg_cfmAlarm_enable
-        txtvav0123_Cfg_cfmDevalarm_enable.Text = AVCConfiguration.vav0_Cfg_cfmDevalarm_enable
-        txtvav0123_Cfg_fvAlarm_enable.Text = AVCConfiguration.vav0_Cfg_fvAlarm_enable
-        txtvav0123_Cfg_fvdevAlarm_enable.Text = AVCConfiguration.vav0_Cfg_fvdevAlarm_enable
-        txtvav0123_Cfg_sashpositionalarm_enable.Text = AVCConfiguration.vav0_Cfg_sashpositionalarm_enable
+        frmSelectSetpointInput.RefreshValveRows(Me)
         chkvav0123_Cfg_cfmAlarm_enable.Checked = Val(AVCConfiguration.vav0_Cfg_cfmAlarm_enable) = 1
         chkvav0123_Cfg_cfmDevalarm_enable.Checked = Val(AVCConfiguration.vav0_Cfg_cfmDevalarm_enable) = 1
         chkvav0123_Cfg_fvAlarm_enable.Checked = Val(AVCConfiguration.vav0_Cfg_fvAlarm_enable) = 1
@@ -113,29 +58,9 @@ Partial Public Class frmConfigureAlarms
     Private Sub UpdateControllerAo()
         If Val(FirmwareLevelTest) >= FirmwareLevelFHMStart And Val(FirmwareLevelTest) <= FirmwareLevelFHMEnd Then
             ' Each valve gets its five alarm parts in the form frmSelectSetpointInput sends them.
-            frmCommunications.SendMessage("vavCfg=0,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav0_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav0_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=0,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav0_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav0_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=0,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav0_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav0_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=0,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav0_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav0_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=0,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & txt_vav0_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & vbCr)
-
-            frmCommunications.SendMessage("vavCfg=1,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav1_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav1_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=1,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav1_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav1_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=1,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav1_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav1_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=1,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav1_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav1_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=1,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_lower_limit & "," & txt_vav1_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & vbCr)
-
-            frmCommunications.SendMessage("vavCfg=2,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav2_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav2_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=2,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav2_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav2_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=2,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav2_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav2_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=2,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav2_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav2_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=2,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav2_Cfg_sashpositionalarm_lower_limit & "," & txt_vav2_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & vbCr)
-
-            frmCommunications.SendMessage("vavCfg=3,cfmalrm," & txtvav0123_Cfg_cfmAlarm_indelay.Text & "," & txtvav0123_Cfg_cfmAlarm_outdelay.Text & "," & txt_vav3_Cfg_cfmAlarm_lower_limit.Text & "," & txt_vav3_Cfg_cfmAlarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=3,cfmdev," & txtvav0123_Cfg_cfmDevalarm_indelay.Text & "," & txtvav0123_Cfg_cfmDevalarm_outdelay.Text & "," & txt_vav3_Cfg_cfmDevalarm_lower_limit.Text & "," & txt_vav3_Cfg_cfmDevalarm_upper_limit.Text & "," & txtvav0123_Cfg_cfmDevalarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=3,fvalrm," & txtvav0123_Cfg_fvAlarm_indelay.Text & "," & txtvav0123_Cfg_fvAlarm_outdelay.Text & "," & txt_vav3_Cfg_fvAlarm_lower_limit.Text & "," & txt_vav3_Cfg_fvAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=3,fvdev," & txtvav0123_Cfg_fvdevAlarm_indelay.Text & "," & txtvav0123_Cfg_fvdevAlarm_outdelay.Text & "," & txt_vav3_Cfg_fvdevAlarm_lower_limit.Text & "," & txt_vav3_Cfg_fvdevAlarm_upper_limit.Text & "," & txtvav0123_Cfg_fvdevAlarm_enable.Text & "," & vbCr)
-            frmCommunications.SendMessage("vavCfg=3,sashalrm," & txtvav0123_Cfg_sashpositionalarm_indelay.Text & "," & txtvav0123_Cfg_sashpositionalarm_outdelay.Text & "," & AVCConfiguration.vav3_Cfg_sashpositionalarm_lower_limit & "," & txt_vav3_Cfg_sashpositionalarm_upper_limit.Text & "," & txtvav0123_Cfg_sashpositionalarm_enable.Text & "," & vbCr)
+            For Row = 0 To 3
+                frmSelectSetpointInput.SendValveAlarms(Me, Row)
+            Next
 
             ' The ninth of the 13 sashDef fields is the sash sensor fault enable (as frmVelAdjust).
             frmCommunications.SendMessage("sashDef=" & AVCConfiguration.sashDefMaxVertWidthFt & "," & AVCConfiguration.sashDefMaxVertHeightFt & "," & _

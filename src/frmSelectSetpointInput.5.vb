@@ -438,35 +438,10 @@ Partial Public Class frmSelectSetpointInput
         ' fvalrm, fvdev, sashalrm. Delays and enables come from the shared txtvav0123_ boxes
         ' and the limits from each vav's own boxes. All values go as typed. Every command ends
         ' with a comma before the carriage return.
-        frmCommunications.SendMessage("vavCfg=0,set," & T("txt_vav0_cfg_setpoint") & "," & T("txt_vav0_Cfg_cfmMinVol") & "," & T("txt_vav0_Cfg_cfmMaxVol") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=0,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav0_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav0_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=0,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav0_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav0_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=0,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav0_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav0_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=0,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav0_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav0_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
-        ' The lower sash position limit comes from AVCConfiguration, not from a text box on
-        ' this screen.
-        frmCommunications.SendMessage("vavCfg=0,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav0_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav0_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
-
-        frmCommunications.SendMessage("vavCfg=1,set," & T("txt_vav1_cfg_setpoint") & "," & T("txt_vav1_Cfg_cfmMinVol") & "," & T("txt_vav1_Cfg_cfmMaxVol") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=1,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav1_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav1_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=1,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav1_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav1_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=1,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav1_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav1_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=1,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav1_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav1_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=1,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav1_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav1_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
-
-        frmCommunications.SendMessage("vavCfg=2,set," & T("txt_vav2_cfg_setpoint") & "," & T("txt_vav2_Cfg_cfmMinVol") & "," & T("txt_vav2_Cfg_cfmMaxVol") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=2,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav2_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav2_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=2,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav2_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav2_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=2,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav2_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav2_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=2,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav2_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav2_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=2,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav2_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav2_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
-
-        frmCommunications.SendMessage("vavCfg=3,set," & T("txt_vav3_cfg_setpoint") & "," & T("txt_vav3_Cfg_cfmMinVol") & "," & T("txt_vav3_Cfg_cfmMaxVol") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=3,cfmalrm," & T("txtvav0123_Cfg_cfmAlarm_indelay") & "," & T("txtvav0123_Cfg_cfmAlarm_outdelay") & "," & T("txt_vav3_Cfg_cfmAlarm_lower_limit") & "," & T("txt_vav3_Cfg_cfmAlarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=3,cfmdev," & T("txtvav0123_Cfg_cfmDevalarm_indelay") & "," & T("txtvav0123_Cfg_cfmDevalarm_outdelay") & "," & T("txt_vav3_Cfg_cfmDevalarm_lower_limit") & "," & T("txt_vav3_Cfg_cfmDevalarm_upper_limit") & "," & T("txtvav0123_Cfg_cfmDevalarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=3,fvalrm," & T("txtvav0123_Cfg_fvAlarm_indelay") & "," & T("txtvav0123_Cfg_fvAlarm_outdelay") & "," & T("txt_vav3_Cfg_fvAlarm_lower_limit") & "," & T("txt_vav3_Cfg_fvAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=3,fvdev," & T("txtvav0123_Cfg_fvdevAlarm_indelay") & "," & T("txtvav0123_Cfg_fvdevAlarm_outdelay") & "," & T("txt_vav3_Cfg_fvdevAlarm_lower_limit") & "," & T("txt_vav3_Cfg_fvdevAlarm_upper_limit") & "," & T("txtvav0123_Cfg_fvdevAlarm_enable") & "," & Chr(13))
-        frmCommunications.SendMessage("vavCfg=3,sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & AVCConfiguration.vav3_Cfg_sashpositionalarm_lower_limit & "," & T("txt_vav3_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
+        For Row = 0 To 3
+            frmCommunications.SendMessage("vavCfg=" & Row & ",set," & T("txt_vav" & Row & "_cfg_setpoint") & "," & T("txt_vav" & Row & "_Cfg_cfmMinVol") & "," & T("txt_vav" & Row & "_Cfg_cfmMaxVol") & "," & Chr(13))
+            SendValveAlarms(f, Row)
+        Next
 
         ' The first field is PurgeCfgHowPurgeTemp, which the form's purge radio buttons set;
         ' they are not read here. Unlike UpdateControllerAo's other three branches, the fume
@@ -478,6 +453,19 @@ Partial Public Class frmSelectSetpointInput
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     End Sub
 
-
+    ''' <summary>
+    ''' Sends valve Row's five alarm parts from the boxes of f (this form, frmFhmMasterTable or
+    ''' frmConfigureAlarms): delays and enables from the shared txtvav0123_ boxes, the limits from
+    ''' the row's own boxes. The lower sash position limit comes from AVCConfiguration, not from
+    ''' a text box on the screen.
+    ''' </summary>
+    Friend Shared Sub SendValveAlarms(ByVal f As Form, ByVal Row As Integer)
+        Dim T = Function(Name As String) Box(f, Name).Text
+        For Each Part In {"cfmalrm,cfmAlarm", "cfmdev,cfmDevalarm", "fvalrm,fvAlarm", "fvdev,fvdevAlarm"}
+            Dim Field As String = Split(Part, ",")(1)
+            frmCommunications.SendMessage("vavCfg=" & Row & "," & Split(Part, ",")(0) & "," & T("txtvav0123_Cfg_" & Field & "_indelay") & "," & T("txtvav0123_Cfg_" & Field & "_outdelay") & "," & T("txt_vav" & Row & "_Cfg_" & Field & "_lower_limit") & "," & T("txt_vav" & Row & "_Cfg_" & Field & "_upper_limit") & "," & T("txtvav0123_Cfg_" & Field & "_enable") & "," & Chr(13))
+        Next
+        frmCommunications.SendMessage("vavCfg=" & Row & ",sashalrm," & T("txtvav0123_Cfg_sashpositionalarm_indelay") & "," & T("txtvav0123_Cfg_sashpositionalarm_outdelay") & "," & CallByName(AVCConfiguration, "vav" & Row & "_Cfg_sashpositionalarm_lower_limit", CallType.Get) & "," & T("txt_vav" & Row & "_Cfg_sashpositionalarm_upper_limit") & "," & T("txtvav0123_Cfg_sashpositionalarm_enable") & "," & Chr(13))
+    End Sub
 
 End Class

@@ -190,20 +190,7 @@ Partial Public Class frmSelectSetpointInput
         Box(f, "txtMaxHorzSashWidth").Text = Val(AVCConfiguration.sashDefMaxHorWidthFt) * 12
         Box(f, "txtMaxHorzSashHeight").Text = Val(AVCConfiguration.sashDefMaxHorHeightFt) * 12
 
-        ' A valve row's boxes are named after the fields that ParsesData fills from that row's
-        ' vavCfg reply (txt_vav1_Cfg_cfmMinVol shows vav1_Cfg_cfmMinVol); the delays and enables,
-        ' one set for the four rows, show row 0's.
-        For Row = 0 To 3
-            For Each Field In {"_Cfg_setpoint", "_Cfg_cfmMinVol", "_Cfg_cfmMaxVol", "_Cfg_cfmAlarm_lower_limit", "_Cfg_cfmAlarm_upper_limit", "_Cfg_cfmDevalarm_lower_limit", "_Cfg_cfmDevalarm_upper_limit", _
-                               "_Cfg_fvAlarm_lower_limit", "_Cfg_fvAlarm_upper_limit", "_Cfg_fvdevAlarm_lower_limit", "_Cfg_fvdevAlarm_upper_limit", "_Cfg_sashpositionalarm_upper_limit"}
-                Box(f, "txt_vav" & Row & Field).Text = CallByName(AVCConfiguration, "vav" & Row & Field, CallType.Get)
-            Next
-        Next
-        For Each Field In {"cfmAlarm", "cfmDevalarm", "fvAlarm", "fvdevAlarm", "sashpositionalarm"}
-            For Each Part In {"_indelay", "_outdelay", "_enable"}
-                Box(f, "txtvav0123_Cfg_" & Field & Part).Text = CallByName(AVCConfiguration, "vav0_Cfg_" & Field & Part, CallType.Get)
-            Next
-        Next
+        RefreshValveRows(f)
 
         Box(f, "txtpurgeCfgPurgeAct").Text = AVCConfiguration.purgeCfgPurgeAct
         Box(f, "txtpurgeCfgPurgeCfm").Text = AVCConfiguration.purgeCfgPurgeCfm
@@ -211,6 +198,27 @@ Partial Public Class frmSelectSetpointInput
         For Each Choice As RadioButton In {Box(f, SashRadios(Val(AVCConfiguration.sashDefSashMode))), Box(f, PurgeRadios(Val(AVCConfiguration.purgeCfgHowPurge)))}
             Choice.Checked = True
             FumeHoodChoice(Choice, SashModeSelect, PurgeCfgHowPurgeTemp)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A valve row's boxes on f are named after the fields that ParsesData fills from that row's
+    ''' vavCfg reply (txt_vav1_Cfg_cfmMinVol shows vav1_Cfg_cfmMinVol); the delays and enables,
+    ''' one set for the four rows, show row 0's. A form without some of the boxes skips them.
+    ''' </summary>
+    Friend Shared Sub RefreshValveRows(ByVal f As Form)
+        For Row = 0 To 3
+            For Each Field In {"_Cfg_setpoint", "_Cfg_cfmMinVol", "_Cfg_cfmMaxVol", "_Cfg_cfmAlarm_lower_limit", "_Cfg_cfmAlarm_upper_limit", "_Cfg_cfmDevalarm_lower_limit", "_Cfg_cfmDevalarm_upper_limit", _
+                               "_Cfg_fvAlarm_lower_limit", "_Cfg_fvAlarm_upper_limit", "_Cfg_fvdevAlarm_lower_limit", "_Cfg_fvdevAlarm_upper_limit", "_Cfg_sashpositionalarm_upper_limit"}
+                For Each b In f.Controls.Find("txt_vav" & Row & Field, True)
+                    b.Text = CallByName(AVCConfiguration, "vav" & Row & Field, CallType.Get)
+                Next
+            Next
+        Next
+        For Each Field In {"cfmAlarm", "cfmDevalarm", "fvAlarm", "fvdevAlarm", "sashpositionalarm"}
+            For Each Part In {"_indelay", "_outdelay", "_enable"}
+                Box(f, "txtvav0123_Cfg_" & Field & Part).Text = CallByName(AVCConfiguration, "vav0_Cfg_" & Field & Part, CallType.Get)
+            Next
         Next
     End Sub
 
