@@ -1672,7 +1672,7 @@ Partial Class frmConfigureAlarms
         '
         Me.Label73.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label73.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label73.Location = New System.Drawing.Point(84, 236)
+        Me.Label73.Location = New System.Drawing.Point(84, 214)
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(164, 23)
         Me.Label73.TabIndex = 99
@@ -1777,7 +1777,7 @@ Partial Class frmConfigureAlarms
         '
         Me.Label76.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label76.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label76.Location = New System.Drawing.Point(84, 214)
+        Me.Label76.Location = New System.Drawing.Point(84, 236)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(164, 23)
         Me.Label76.TabIndex = 98

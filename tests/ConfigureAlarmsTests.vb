@@ -37,9 +37,15 @@ Public Class ConfigureAlarmsTests
                        .txt_vav2_Cfg_cfmAlarm_upper_limit.Text = Limit
                        Raise(.txt_vav2_Cfg_cfmAlarm_upper_limit, "KeyDown", New KeyEventArgs(Keys.D1))
                        Raise(.chkvav0123_Cfg_fvdevAlarm_enable, "Click", EventArgs.Empty)
+                       ' a delay typed on the row labelled "Alarm In Delay" is the in-delay
+                       Dim Top = Function(c As Control) .PointToClient(c.Parent.PointToScreen(c.Location)).Y
+                       Dim InDelay As TextBox = { .txtvav0123_Cfg_cfmAlarm_indelay, .txtvav0123_Cfg_cfmAlarm_outdelay}.OrderBy(Function(b) Math.Abs(Top(b) - Top(.Label76))).First()
+                       Assert.Equal("Alarm In Delay (sec.)", .Label76.Text)
+                       InDelay.Text = "7"
+                       Raise(InDelay, "KeyDown", New KeyEventArgs(Keys.D7))
                        .cmdUpdateControllerAo.PerformClick()
                        Dim Row2() As String = SelectSetpointInputTests.Fields(Controller.Query("vavCfg=2"))
-                       Assert.Equal({Limit, Enable}, {Row2(7), Row2(23)})
+                       Assert.Equal({Limit, Enable, "7", "10"}, {Row2(7), Row2(23), Row2(4), Row2(5)})
                        Assert.False(.cmdUpdateControllerAo.Visible)
                        .Close()
                    End With
