@@ -333,7 +333,7 @@ Partial Public Class frmMainUI
         If FirmwareLevelTest >= 5002011002 Then ToolTip1.SetToolTip(Me.lblSetpoint, "Airflow Setpoint Range Maximum = " & AVCMeasuredData.pidFlow_setpoint_max & vbCrLf & "Airflow Setpoint Range Minimum = " & AVCMeasuredData.pidFlow_setpoint_min)
         '***************
         lblSetpoint.Text = ConvertCfmToUiUnits(AVCMeasuredData.pidFlow_setpoint)
-        If Val(lblSetpoint.Text) >= AVCMeasuredData.pidFlow_setpoint_max Or Val(lblSetpoint.Text) <= AVCMeasuredData.pidFlow_setpoint_min Then
+        If Val(AVCMeasuredData.pidFlow_setpoint) >= AVCMeasuredData.pidFlow_setpoint_max Or Val(AVCMeasuredData.pidFlow_setpoint) <= AVCMeasuredData.pidFlow_setpoint_min Then
           lblSetpoint.BackColor = Color.Yellow
         Else
           lblSetpoint.BackColor = Color.LightGray
@@ -467,7 +467,7 @@ Partial Public Class frmMainUI
         nimAirflow.RangeFills(3).Width = 15
         MinDisplay = 0
         If Val(FirmwareLevelTest) >= FirmwareLevelFHMStart And Val(FirmwareLevelTest) <= FirmwareLevelFHMEnd Then
-          MaxDisplay = ActiveCfmLowLimit
+          MaxDisplay = ConvertCfmToUiUnits(ActiveCfmLowLimit)
         Else
           MaxDisplay = ConvertCfmToUiUnits(AVCConfiguration.cfmAlrm_lowerThreshold)
         End If
@@ -483,7 +483,7 @@ Partial Public Class frmMainUI
         nimAirflow.RangeFills(1).Width = 5
 
         If Val(FirmwareLevelTest) >= FirmwareLevelFHMStart And Val(FirmwareLevelTest) <= FirmwareLevelFHMEnd Then
-          MinDisplay = ActiveCfmHighLimit
+          MinDisplay = ConvertCfmToUiUnits(ActiveCfmHighLimit)
         Else
           MinDisplay = ConvertCfmToUiUnits(AVCConfiguration.cfmAlrm_UpperThreshold)
         End If

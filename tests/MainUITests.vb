@@ -29,20 +29,27 @@ Public Class MainUITests
     End Sub
 
     <Fact>
-    Public Sub VelocityRowsShowInTheUsersUnits()
+    Public Sub RowsShowInTheUsersUnits()
         Ui.Run(Sub()
                    Controller.Connect()
-                   ' Digital input 1 picks configuration row 1: setpoint 60 fpm, high alarm from 120.
+                   ' Digital input 1 picks configuration row 1: setpoint 60 fpm, high alarm from 120,
+                   ' airflow alarm below 200 and above 1400 cfm.
                    Controller.Query("diPoll=1,1")
                    UiVelUnits = 2
+                   UiUnits = 4
                    Dim f As frmMainUI = frmMainUI
                    f.Show()
                    Ui.Pump(1500)
                    Dim setpoint As String = "Setpoint: " & ConvertFpmToUiVelUnits(60)
+                   Dim alarms As Double() = {ConvertCfmToUiUnits(200), ConvertCfmToUiUnits(1400)}
                    UiVelUnits = 0
+                   UiUnits = 0
                    Controller.Reset()
                    Assert.Equal(setpoint, f.lblDisplayFVSetpoint.Text)
                    Assert.Equal(f.GaugeAirVelocity.Range.Maximum, f.GaugeAirVelocity.RangeFills(2).Range.Maximum, 3)
+                   ' The 520 cfm setpoint is inside its range of 250 to 1400 cfm.
+                   Assert.Equal(Color.LightGray, f.lblSetpoint.BackColor)
+                   Assert.Equal(alarms, {f.nimAirflow.RangeFills(1).Range.Maximum, f.nimAirflow.RangeFills(2).Range.Minimum})
                End Sub)
     End Sub
 
