@@ -10,9 +10,12 @@ Public Class PrintingTests
         Dim before As String() = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.pdf"), {})
         ' Ui's dialog timer answers the PrintDialog with OK.
         Ui.Run(Sub()
-                   ShowUiWindow("frmConfigForm_8x111", 0, 0)
-                   frmConfigForm_8x111.PrintToolStripMenuItem.PerformClick()
-                   frmConfigForm_8x111.Close()
+                   ' The sheet runs past the bottom of the screen, as Pg2 does where ShowUiWindow puts it
+                   ' on a screen 1000 px high.
+                   ShowUiWindow("frmConfigFormPg2_8x11", 0, 0)
+                   frmConfigFormPg2_8x11.Top = Screen.PrimaryScreen.Bounds.Height - 500
+                   frmConfigFormPg2_8x11.PrintToolStripMenuItem.PerformClick()
+                   frmConfigFormPg2_8x11.Close()
                End Sub)
 
         ' The job is written a few seconds later; its first page is rendered once the file is whole.

@@ -48,8 +48,12 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Using image As New Bitmap(printForm.ClientSize.Width, printForm.ClientSize.Height), document As New PrintDocument
                 printForm.Refresh()
                 Application.DoEvents()
+                ' Only the part of the client area that is on the screen is copied; the rest stays blank.
+                Dim area As New Rectangle(printForm.PointToScreen(Point.Empty), image.Size)
+                Dim shown As Rectangle = Rectangle.Intersect(area, Screen.PrimaryScreen.Bounds)
                 Using g As Graphics = Graphics.FromImage(image)
-                    g.CopyFromScreen(printForm.PointToScreen(Point.Empty), Point.Empty, image.Size)
+                    g.Clear(Color.White)
+                    If Not shown.IsEmpty Then g.CopyFromScreen(shown.Location, shown.Location - New Size(area.Location), shown.Size)
                 End Using
                 document.PrinterSettings = PrinterSettings
                 document.DefaultPageSettings = PrinterSettings.DefaultPageSettings
