@@ -64,6 +64,8 @@ Partial Public Class frmCommunications
             lblVreturn.Text = ParsesData(rxBuff)
             If chkEcho.Checked Then rtbMessages.AppendText(rxBuff & vbLf)
         Next
+        ' The dashboard's status light flashes, a second lit and a second red, while replies come in.
+        frmMainUI.tsbComStatus.BackColor = If(Now.Second Mod 2 = 0, Color.LimeGreen, Color.Red)
         lblRxPacketCount.Text = TotalRxPackets
         lblRxPacketProcessedCount.Text = TotalRxPacketsProcessed
     End Sub
@@ -87,6 +89,7 @@ Partial Public Class frmCommunications
             AutopollEnable = False
             gbCommPortStopBit.Enabled = True
             cmdConnection.Text = "Connect"
+            frmMainUI.ShowLinkState()
             Exit Sub
         End If
         Try
@@ -100,6 +103,7 @@ Partial Public Class frmCommunications
         CommPortStatus = True
         gbCommPortStopBit.Enabled = False
         cmdConnection.Text = "Disconnect"
+        frmMainUI.ShowLinkState()
         GetFirmwareVersion()
         If rxBuff = "" Then
             MsgBox("Communications Timeout. Please verify AVC USB Comm Port selected then reconnect.", MsgBoxStyle.Critical)

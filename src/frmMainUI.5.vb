@@ -32,7 +32,7 @@ Partial Public Class frmMainUI
         ' The port list and choice are the communications window's.
         tscbCommPortSelect.Items.AddRange(frmCommunications.cmboCommPortSelect.Items.Cast(Of Object).ToArray())
         tscbCommPortSelect.Text = frmCommunications.cmboCommPortSelect.Text
-        If frmCommunications.SerialPort1.IsOpen Then tsbConnect.Text = "Disconnect" : tscbCommPortSelect.BackColor = Color.LightGreen
+        ShowLinkState()
     End Sub
 
     Private Sub frmMainUI_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -311,7 +311,14 @@ Partial Public Class frmMainUI
 #Region " Tools "
     Private Sub tsbConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbConnect.Click
         frmCommunications.Connect_Disconnect()
-        If frmCommunications.SerialPort1.IsOpen Then tsbConnect.Text = "Disconnect" : tscbCommPortSelect.BackColor = Color.LightGreen Else tsbConnect.Text = "Connect" : tscbCommPortSelect.BackColor = Color.Salmon
+    End Sub
+
+    ''' <summary>
+    ''' The Connect button and the port box show whether the link is open, whichever window opened
+    ''' or closed it; the status light goes back to red while it is closed.
+    ''' </summary>
+    Public Sub ShowLinkState()
+        If frmCommunications.SerialPort1.IsOpen Then tsbConnect.Text = "Disconnect" : tscbCommPortSelect.BackColor = Color.LightGreen Else tsbConnect.Text = "Connect" : tscbCommPortSelect.BackColor = Color.Salmon : tsbComStatus.BackColor = Color.Red
     End Sub
 
     Private Sub tscbCommPortSelect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tscbCommPortSelect.SelectedIndexChanged
@@ -337,6 +344,11 @@ Partial Public Class frmMainUI
     ' Leaving a box lets the tick refresh it again: flag 1 is the deadband's, 4 the D term's.
     Private Sub txtControlDeadband_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtControlDeadband.LostFocus, txtPidD.LostFocus
         If sender Is txtControlDeadband Then OkTc(1) = True Else OkTc(4) = True
+    End Sub
+
+    ' The control diagram's six values open Control Parameters, where they are changed.
+    Private Sub txtPidP_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSetpointOffset.DoubleClick, txtControlDeadband.DoubleClick, txtPidP.DoubleClick, txtPidI.DoubleClick, txtUpperLimit.DoubleClick, txtLowerLimit.DoubleClick
+        ShowUiWindow("frmPIDControlInput", 0, 0)
     End Sub
 
     ' The velocity gauge follows a new filter value at once rather than at the next tick.

@@ -25,9 +25,11 @@ Public Class CommunicationsTests
                    Assert.Equal("3A7F0C21", AVCConfiguration.cpuId)
                    Assert.Equal("520", AVCMeasuredData.flow)
                    Assert.True(AutopollEnable And frmMainUI.Visible)
+                   Assert.Equal("Disconnect", frmMainUI.tsbConnect.Text)
                    frmCommunications.cmdConnection.PerformClick()
                    Assert.False(frmCommunications.SerialPort1.IsOpen Or AutopollEnable)
-                   Assert.Equal("Connect", frmCommunications.cmdConnection.Text)
+                   ' the dashboard's button follows the link closed here
+                   Assert.Equal({"Connect", "Connect"}, {frmCommunications.cmdConnection.Text, frmMainUI.tsbConnect.Text})
                End Sub)
     End Sub
 

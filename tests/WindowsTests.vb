@@ -233,7 +233,9 @@ Public Class WindowsTests
                    Controller.Connect()
                    Controller.Reset()
                    GetConfigurationData()
-                   ShowUiWindow("frmPIDControlInput", 0, 0)
+                   ' a double click on the dashboard's P box opens the window
+                   frmMainUI.Show()
+                   Raise(frmMainUI.txtPidP, "DoubleClick", EventArgs.Empty)
                    Dim f As frmPIDControlInput = frmPIDControlInput
                    ' Shown x100: P 0.5 as 50.
                    Assert.Equal(" 50", f.txtPidP.Text)
@@ -247,9 +249,11 @@ Public Class WindowsTests
                    Assert.Equal("flPid=.8,.2,0,1,.03,16,50", Controller.Query("flPid="))
                    Assert.Equal("actLimit=2,90,10,30", Controller.Query("actLimit="))
                    f.Close()
-                   ShowUiWindow("frmPIDControlInput", 0, 0)
+                   Raise(frmMainUI.txtPidP, "DoubleClick", EventArgs.Empty)
                    Assert.Equal(" 80", frmPIDControlInput.txtPidP.Text)
                    frmPIDControlInput.Close()
+                   Ui.Pump(700)
+                   Assert.Equal(" 80", frmMainUI.txtPidP.Text)
                    Controller.Reset()
                End Sub)
     End Sub
