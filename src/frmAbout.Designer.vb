@@ -22,16 +22,28 @@ Partial Class frmAbout
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.btnRevisions = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'btnRevisions
+        '
+        Me.btnRevisions.Location = New System.Drawing.Point(140, 250)
+        Me.btnRevisions.Name = "btnRevisions"
+        Me.btnRevisions.Size = New System.Drawing.Size(120, 23)
+        Me.btnRevisions.TabIndex = 0
+        Me.btnRevisions.Text = "Revision History"
+        Me.btnRevisions.UseVisualStyleBackColor = True
         '
         'frmAbout
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.Controls.Add(Me.btnRevisions)
         Me.Name = "frmAbout"
         Me.Text = "About"
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents btnRevisions As System.Windows.Forms.Button
 End Class

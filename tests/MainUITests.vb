@@ -109,6 +109,21 @@ Public Class MainUITests
     End Sub
 
     <Fact>
+    Public Sub AboutOpensRevisionHistory()
+        Ui.Run(Sub()
+                   frmMainUI.Show()
+                   frmMainUI.AboutToolStripMenuItem.PerformClick()
+                   ' Its Load reads WMI, which Mono lacks; Mono closes the program on that error,
+                   ' which asks first: answered No, the program stays.
+                   Ui.Answer = DialogResult.No
+                   frmAbout.btnRevisions.PerformClick()
+                   Assert.True(FrmRevisions.IsHandleCreated)
+                   FrmRevisions.Close()
+                   frmAbout.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GaugesMoveCloseAndComeBack()
         Ui.Run(Sub()
                    Dim f As frmMainUI = frmMainUI
