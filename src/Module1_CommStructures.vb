@@ -1040,9 +1040,9 @@ Module Module1_CommStructures
                     frmCommunications.SendMessage("demoMode=" & vbCr)
                 End If
 
-                ' Each part is tested on its own rather than as a packed level. 5.2.10 qualifies,
-                ' while 5.2.9 and 6.0.20 do not. The same test appears in GetConfigurationData.
-                If AVCConfiguration.FWVersionMajor > 4 And AVCConfiguration.FWVersionMinor > 1 And AVCConfiguration.FWVersionBeta > 9 Then
+                ' The parts are compared in order, major first. 5.2.10 and 6.0.20 qualify,
+                ' while 5.2.9 does not. The same test appears in GetConfigurationData.
+                If AVCConfiguration.FWVersionMajor > 5 Or (AVCConfiguration.FWVersionMajor = 5 And (AVCConfiguration.FWVersionMinor > 2 Or (AVCConfiguration.FWVersionMinor = 2 And AVCConfiguration.FWVersionBeta > 9))) Then
                     frmCommunications.SendMessage("BACnetFHSetpoint=" & vbCr)
                 End If
 
@@ -1225,7 +1225,7 @@ Module Module1_CommStructures
                 frmCommunications.SendMessage("demoMode=" & vbCr)
             End If
 
-            If AVCConfiguration.FWVersionMajor > 4 And AVCConfiguration.FWVersionMinor > 1 And AVCConfiguration.FWVersionBeta > 9 Then
+            If AVCConfiguration.FWVersionMajor > 5 Or (AVCConfiguration.FWVersionMajor = 5 And (AVCConfiguration.FWVersionMinor > 2 Or (AVCConfiguration.FWVersionMinor = 2 And AVCConfiguration.FWVersionBeta > 9))) Then
                 frmCommunications.SendMessage("BACnetFHSetpoint=" & vbCr)
             End If
 
@@ -1900,7 +1900,7 @@ GoOn0:
                             ' character dropped.
                             AVCConfiguration.DisplayVersionMajor = Microsoft.VisualBasic.Fix(Val(lTest))
                             PositionPrior2 = 1 + InStr(lTest, ".")
-                            lTest = Microsoft.VisualBasic.Right(v3, Len(AVCConfiguration.version) - PositionPrior2)
+                            lTest = Microsoft.VisualBasic.Right(v3, Len(v3) - PositionPrior2 + 1)
                             AVCConfiguration.DisplayVersionMinor = Microsoft.VisualBasic.Fix(Val(lTest))
                             PositionPrior3 = InStr(lTest, ".")
                             lTest = Microsoft.VisualBasic.Right(v3, Len(lTest) - PositionPrior3)
