@@ -56,6 +56,14 @@ Partial Module Module2_PublicFunctions
 
         End If
         filename = frmSystem.SaveFileDialog1.FileName
+        ' With the port closed no file is opened, so an existing file under this name is kept.
+        If frmCommunications.SerialPort1.IsOpen = False Then
+            AutopollEnable = 0
+            MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
+            frmCommunications.chkAutoPollEnable.CheckState = TempCurrentCheckState
+            SleepX = tempSavedSleepX
+            Exit Sub
+        End If
         ' OpenMode.Output creates the file or empties an existing one. A previous configuration
         ' under the same name is lost as soon as this line runs.
         FileOpen(1, filename, OpenMode.Output)
@@ -2614,11 +2622,11 @@ Partial Module Module2_PublicFunctions
 
             End If
 
-            ' All three firmware fields must each be above their own limit for BACnetFHSetpoint to
-            ' be queried.
-            If AVCConfiguration.FWVersionMajor > 4 And _
-                AVCConfiguration.FWVersionMinor > 1 And _
-                AVCConfiguration.FWVersionBeta > 9 Then
+            ' BACnetFHSetpoint is only queried when the firmware version, compared field by field
+            ' from major to beta, is newer than 5.2.9, as in GetConfigurationData and the restore.
+            If AVCConfiguration.FWVersionMajor > 5 Or _
+                (AVCConfiguration.FWVersionMajor = 5 And (AVCConfiguration.FWVersionMinor > 2 Or _
+                (AVCConfiguration.FWVersionMinor = 2 And AVCConfiguration.FWVersionBeta > 9))) Then
                 TestDone = 0
                 frmCommunications.SendMessage("BACnetFHSetpoint=" & Chr(13))
                 Threading.Thread.Sleep(SleepX)
