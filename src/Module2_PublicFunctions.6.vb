@@ -190,11 +190,11 @@ Partial Module Module2_PublicFunctions
                 Case "Days"
                     ReturnValue = Convert.ToInt32(diff.Days)
                 Case "Hours"
-                    ReturnValue = Convert.ToInt32(diff.Hours)
+                    ReturnValue = Convert.ToInt32(Math.Truncate(diff.TotalHours))
                 Case "Minutes"
-                    ReturnValue = Convert.ToInt32(diff.Minutes)
+                    ReturnValue = Convert.ToInt32(Math.Truncate(diff.TotalMinutes))
                 Case "Seconds"
-                    ReturnValue = Convert.ToInt32(diff.Seconds)
+                    ReturnValue = Convert.ToInt32(Math.Truncate(diff.TotalSeconds))
             End Select
             CalculateTimeBetweenDates = ReturnValue
         Catch ex As Exception
