@@ -178,14 +178,21 @@ Partial Module Module2_PublicFunctions
             If My.Computer.FileSystem.FileExists(RSDPath) Then
                 My.Computer.FileSystem.DeleteFile(RSDPath)
             End If
-            My.Computer.Network.DownloadFile("http://updates.example/software/RSD.txt", RSDPath)
+            Try
+                My.Computer.Network.DownloadFile("http://updates.example/software/RSD.txt", RSDPath)
+            Catch rsdEx As Exception
+                If Not (AutoCheckForUpdates) Then Throw
+                If (DebugModeFlag = True) Then
+                    MsgBox(rsdEx.Message)
+                End If
+            End Try
         Catch ex As Exception
             If (DebugModeFlag = True) Then
                 MsgBox(ex.Message)
                 MsgBox(ex.StackTrace)
             End If
-            ' An RSD download failure after a successful version check also lands here, so the
-            ' available version still becomes "n/a".
+            ' An RSD download failure lands here only when AutoCheckForUpdates is off, so the
+            ' available version then becomes "n/a".
             CurrentVersionAvailable = "n/a"
             ' Errors are only shown when the check was started from the About form. Automatic
             ' checks fail silently.
