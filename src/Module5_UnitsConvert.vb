@@ -59,6 +59,8 @@ Module Module5_UnitsConvert
             Case 0 'cfm
                 If UiDisplayPrecisionIndex = 0 Then
                     CalcValue = Format(Val(Xu), "0")    'round to zero decimals
+                Else
+                    CalcValue = Format(Val(Xu), UiDisplayPrecision)
                 End If
 
             Case 1 'cms
@@ -73,7 +75,7 @@ Module Module5_UnitsConvert
                 If UiDisplayPrecisionIndex = 0 Then
                     CalcValue = Val(Xu) * Cfm2Cmm
                 Else
-                    CalcValue = Format(CDbl(Format(Xu, "")) * Cfm2Cmm, UiDisplayPrecision)
+                    CalcValue = Format(Val(Xu) * Cfm2Cmm, UiDisplayPrecision)
                 End If
 
             Case 3 'cmh
@@ -145,6 +147,8 @@ Module Module5_UnitsConvert
             Case 0 'fpm
                 If UiVelDisplayPrecisionIndex = 0 Then
                     CalcValue = Format(Val(Xu), "0")    'round to zero decimals
+                Else
+                    CalcValue = Format(Val(Xu), UiVelDisplayPrecision)
                 End If
 
             Case 1 'mpm
@@ -159,7 +163,7 @@ Module Module5_UnitsConvert
                     ' For example, 1000 fpm gives 5.08 m/s.
                     CalcValue = Val(Xu) * Fpm2Mps
                 Else
-                    CalcValue = Format(CDbl(Format(Xu, "")) * Fpm2Mps, UiVelDisplayPrecision)
+                    CalcValue = Format(Val(Xu) * Fpm2Mps, UiVelDisplayPrecision)
                 End If
         End Select
 
