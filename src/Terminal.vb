@@ -36,6 +36,7 @@ Module Terminal_mod
         msPort.StopBits = StopBits.One
         msPort.ReadTimeout = 2000
         msPort.WriteTimeout = 500
+        msPort.Open()
 
     End Sub
 
@@ -121,9 +122,10 @@ Class clsLEDC
             eLEDCType = Right(varSplit(0), varSplit(0).Length - 4)
         Else
             strStatusMessage = "Controller not determined: " & varSplit(0)
+            Exit Sub
         End If
-        ' A response without a colon throws here.
-        strTempName = varSplit(1)
+        ' A response without a colon leaves the name unset.
+        If varSplit.Length > 1 Then strTempName = varSplit(1)
         lngControllerCount += 1 'Will not support multiple controllers
         'Save the status string.
         strStatusMessage = eLEDCType.ToString() & ":  Connected successfully"
@@ -154,11 +156,12 @@ Class clsLEDC
         Dim varsplit As Object
         varsplit = Split(lf_string, ":")
         ' Returns 0 unless the second colon-separated field of the received line is "PS".
-        If Not varsplit(1) = "PS" Then Return 0
+        If UBound(varsplit) < 1 OrElse Not varsplit(1) = "PS" Then Return 0
 
         Dim strResp = WriteSerialData(msPort, "GV" & CHID & vbCrLf, 0.3)
 
-        VR_string = strResp.TrimStart("VR" & CHID & " ")
+        VR_string = strResp
+        If VR_string.StartsWith("VR" & CHID & " ") Then VR_string = VR_string.Substring(("VR" & CHID & " ").Length)
         varsplit = Split(VR_string, eAddress.CR)
         ' CDbl parses with the current culture, so the reply's decimal separator must match it.
         GetVoltage = CDbl(varsplit(0))
