@@ -53,8 +53,8 @@ Public Class frmCfmAdjust
         If AVCConfiguration.actCh < 3 Then
             ' In single-channel mode only channel 1 is rewritten, and channel 2 is sent as last
             ' read.
-            txtSensorPair1CfmAdjust.Text = txtCfmAdjust.Text
-            txtSensorPair1FullScaleCfm.Text = ConvertUiUnitsToCfm(lblFullScaleCfm.Text)
+            If txtSensorPair1CfmAdjust.BackColor <> Color.Yellow Then txtSensorPair1CfmAdjust.Text = txtCfmAdjust.Text
+            If txtSensorPair1FullScaleCfm.BackColor <> Color.Yellow Then txtSensorPair1FullScaleCfm.Text = ConvertUiUnitsToCfm(lblFullScaleCfm.Text)
         Else
             ' Each ratio is the total full scale over one channel's share, so a new total splits
             ' in the old proportions. With 600 and 400 CFM the ratios are 1000/600 and 1000/400,
