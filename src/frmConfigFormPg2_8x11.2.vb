@@ -7,12 +7,13 @@ Partial Public Class frmConfigFormPg2_8x11
     ''' </summary>
     Sub PrintCalibrationForm() Handles PrintToolStripMenuItem.Click
 
+        PrintDialog1.PrinterSettings = PrintForm1.PrinterSettings
         DialogResult = PrintDialog1.ShowDialog          ' let user select printer in a dialog
         If DialogResult = Windows.Forms.DialogResult.OK Then
             ' The menu bar lies inside the client area, so it is hidden while printing and shown
             ' again afterwards.
             MenuStrip1.Visible = False
-            PrintDialog1.PrintToFile = False            ' printing to file crashes
+            PrintDialog1.PrinterSettings.PrintToFile = False            ' printing to file crashes
             PrintForm1.PrinterSettings = PrintDialog1.PrinterSettings
             ' Margins are zeroed after the dialog's printer settings are taken, so they apply to
             ' the chosen printer; the bottom margin is left unchanged.
