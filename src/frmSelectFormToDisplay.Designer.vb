@@ -128,7 +128,7 @@ Partial Class frmSelectFormToDisplay
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(342, 149)
+        Me.ClientSize = New System.Drawing.Size(342, 428)
         Me.Controls.Add(Me.cmdSetpointConfiguration)
         Me.Controls.Add(Me.cmdDisplayfrmAiConfig)
         Me.Controls.Add(Me.cmdDisplayfrmAirflow)
