@@ -270,6 +270,7 @@ Public Class frmSystem
                 MsgBox("Please Restart Insight To Load Configuration from Computer Disk File ", MsgBoxStyle.Information, Nothing)
                 ForceCloseFromMainUI = True
                 frmCommunications.Close()
+                Exit Sub
             End If
 
             ' The previous TotalWaitSeconds is saved so every exit path can put it back after the
@@ -479,9 +480,9 @@ Public Class frmSystem
 
         ProgramPath9X_FM_Exe = True
         ' Each location is probed by starting the program. Shell throws when the executable is
-        ' missing, which clears the flag. A copy that is found is left running minimized.
+        ' missing, which clears the flag. A copy that is found is started minimized and then ended.
         Try
-            Shell("c:\Program Files\Flash Magic\FM", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files\Flash Magic\FM", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             ProgramPath9X_FM_Exe = False
             If DebugModeFlag Then
@@ -494,7 +495,7 @@ Public Class frmSystem
 
         ProgramPath9X_FMPSNET_Addon = True
         Try
-            Shell("c:\Program Files\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             ProgramPath9X_FMPSNET_Addon = False
             If DebugModeFlag Then
@@ -508,7 +509,7 @@ Public Class frmSystem
         '64 bit (x86)
         ProgramPathX86_FM_Exe = True
         Try
-            Shell("c:\Program Files (x86)\Flash Magic\FM", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files (x86)\Flash Magic\FM", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             ProgramPathX86_FM_Exe = False
             If DebugModeFlag Then
@@ -520,7 +521,7 @@ Public Class frmSystem
 
         ProgramPathX86_FMPSNET_Addon = True
         Try
-            Shell("c:\Program Files (x86)\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files (x86)\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             ProgramPathX86_FMPSNET_Addon = False
             If DebugModeFlag Then
@@ -533,7 +534,7 @@ Public Class frmSystem
 
         FmStatusPlainFM = True
         Try
-            Shell("FM", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("FM", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FmStatusPlainFM = False
             If DebugModeFlag Then
@@ -546,7 +547,7 @@ Public Class frmSystem
 
         FMPSNETStatusPlainFMPSNET = True
         Try
-            Shell("fmpsnet", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("fmpsnet", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FMPSNETStatusPlainFMPSNET = False
             If DebugModeFlag Then
@@ -578,6 +579,10 @@ Public Class frmSystem
         Else
             InstallFlashMagicMessage = FileToSend & " Can Not Execute." & vbCrLf & vbCrLf & "Additional Application Software Is Required To Complete This Task." & vbCrLf & vbCrLf & vbCrLf & "Please Contact Valdarel Techinical Support At 555-010-0199" & vbCrLf & vbCrLf & vbCrLf
             MsgBox(InstallFlashMagicMessage)
+            Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+            Me.Cursor = Cursors.Arrow
+            lblUploadingSystemFirmware.Visible = False
+            lblUploadingSystemFirmware1.Visible = False
             pnlUtilitiesFunctions.Enabled = True
             Exit Sub
 
@@ -798,6 +803,13 @@ Public Class frmSystem
         ForceCloseFromMainUI = True
         frmCommunications.Close()
 
+    End Sub
+
+    Private Sub EndProbeProcess(ByVal ProcessId As Integer)
+        Try
+            Process.GetProcessById(ProcessId).Kill()
+        Catch ex As Exception
+        End Try
     End Sub
 
     ''' <summary>
