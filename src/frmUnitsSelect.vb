@@ -206,7 +206,7 @@ Public Class frmUnitsSelect
 
         Else
 
-            If cmboUiDisplayPrecision.SelectedIndex < 1 Then
+            If cmboUiDisplayPrecision.SelectedIndex < 1 AndAlso cmboUiDisplayPrecision.Items.Count > 1 Then
                 cmboUiDisplayPrecision.SelectedIndex = 1
                 UiDisplayPrecision = CStr(cmboUiDisplayPrecision.SelectedItem)
                 UiDisplayPrecisionIndex = 1
@@ -227,7 +227,7 @@ Public Class frmUnitsSelect
 
         Else
 
-            If cmboUiDisplayPrecision.SelectedIndex < 1 Then
+            If cmboUiDisplayPrecision.SelectedIndex < 1 AndAlso cmboUiDisplayPrecision.Items.Count > 1 Then
                 cmboUiDisplayPrecision.SelectedIndex = 1
                 UiDisplayPrecision = CStr(cmboUiDisplayPrecision.SelectedItem)
                 UiDisplayPrecisionIndex = 1
