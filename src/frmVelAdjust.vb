@@ -13,6 +13,7 @@ Public Class frmVelAdjust
     Dim PbCounter As Integer
     Dim SashStartPosition As Integer
     Dim ControlOutputStartPosition As Integer
+    Dim InModalStep As Boolean
 
 
     Friend Sub RefreshScreenData()
@@ -86,7 +87,12 @@ Public Class frmVelAdjust
         currentEnumVal2 = AutopollEnable
         DisableControllerDataRequests = True
         AutopollEnable = False
-        UpdateController()
+        InModalStep = True
+        Try
+            UpdateController()
+        Finally
+            InModalStep = False
+        End Try
         DisableControllerDataRequests = currentEnumVal
         AutopollEnable = currentEnumVal2
         NeedToCommitToFlash = True
@@ -146,13 +152,16 @@ Public Class frmVelAdjust
     End Sub
 
     ''' <summary>
-    ''' Polling stops first. Switching away then closes the form unless SnipIt is set.
+    ''' Polling stops first. Switching away then closes the form unless SnipIt is set or one of
+    ''' its own dialogs is showing.
     ''' </summary>
     Private Sub frmVelAdjust_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         chkPollForMeasuredData.Checked = False
         IHaveFocus = False
         If (frmCommunications.SnipIt) Then
             ' nothing- we have to leave it open to talk to the snipit
+        ElseIf InModalStep Then
+            ' nothing- its own dialog is showing
         Else
             Me.Close()
         End If
@@ -379,7 +388,12 @@ Public Class frmVelAdjust
     End Sub
 
     Private Sub cmdResetOffsetToZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetOffsetToZero.Click
-        ResetOffsetToZero()
+        InModalStep = True
+        Try
+            ResetOffsetToZero()
+        Finally
+            InModalStep = False
+        End Try
     End Sub
 
     ''' <summary>
@@ -489,6 +503,11 @@ Public Class frmVelAdjust
     End Sub
 
     Private Sub cmdSaveToDisk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveToDisk.Click
-        SaveCalDataToDisk()
+        InModalStep = True
+        Try
+            SaveCalDataToDisk()
+        Finally
+            InModalStep = False
+        End Try
     End Sub
 End Class
