@@ -19,11 +19,12 @@ Partial Public Class frmConfigForm_8x111
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
 
+        PrintDialog1.PrinterSettings = PrintForm1.PrinterSettings
         DialogResult = PrintDialog1.ShowDialog          ' let user select printer in a dialog
         If DialogResult = Windows.Forms.DialogResult.OK Then
             ' The menu bar lies inside the client area, so it is hidden while printing.
             MenuStrip1.Visible = False
-            PrintDialog1.PrintToFile = False            ' printing to file crashes
+            PrintDialog1.PrinterSettings.PrintToFile = False            ' printing to file crashes
             PrintForm1.PrinterSettings = PrintDialog1.PrinterSettings
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = 0
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = 0
