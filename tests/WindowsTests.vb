@@ -143,6 +143,7 @@ Public Class WindowsTests
                        (s.cmdDisplayfrmSystem, Function() frmSystem),
                        (s.cmdSetpointConfiguration, Function() frmSetpoints)}
                    For Each b In buttons
+                       Assert.True(s.ClientRectangle.Contains(b.Button.Bounds), b.Button.Text)
                        b.Button.PerformClick()
                        Assert.True(b.Form().Visible, b.Button.Text)
                        ' Airflow opens usable, with its settings read only.
@@ -190,12 +191,20 @@ Public Class WindowsTests
                        Assert.Equal("LPS", frmCfmAdjust.Label29.Text)
                        frmCfmAdjust.Close()
                        Assert.Equal("0.51", ConvertFpmToUiVelUnits(100))
+                       ' A reading not yet received converts as zero.
+                       Assert.Equal("0.00", ConvertFpmToUiVelUnits(""))
 
                        ' The controller's display units go to the controller.
                        f.cmboAfcVolumeUnits.SelectedIndex = 2
                        Raise(f.cmboAfcVolumeUnits, "SelectionChangeCommitted", EventArgs.Empty)
                        f.cmdUpdateController.PerformClick()
                        Assert.Equal("flUnits=0,0,2,0", Controller.Query("flUnits="))
+
+                       ' FPM leaves the precision list one entry long; choosing it keeps that entry.
+                       f.CmboVelUnits.SelectedIndex = 0
+                       Raise(f.CmboVelUnits, "SelectionChangeCommitted", EventArgs.Empty)
+                       f.cmboUiDisplayPrecision.SelectedIndex = 0
+                       Assert.Equal(0, UiDisplayPrecisionIndex)
                    Finally
                        f.cmboUiUnits.SelectedIndex = 0
                        Raise(f.cmboUiUnits, "SelectionChangeCommitted", EventArgs.Empty)
