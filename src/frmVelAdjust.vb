@@ -78,13 +78,13 @@ Public Class frmVelAdjust
     End Sub
 
     Private Sub cmdUpdateController_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdateController.Click
-        Dim currentEnumVal As Boolean
-        Dim currentEnumVal2 As Boolean
+        Dim SaveDisableControllerDataRequests As Boolean
+        Dim SaveAutopollEnable As Boolean
 
         ' Suspends data requests and autopolling while the sashDef message is sent. The previous
         ' values are restored afterwards rather than simply switched back on.
-        currentEnumVal = DisableControllerDataRequests
-        currentEnumVal2 = AutopollEnable
+        SaveDisableControllerDataRequests = DisableControllerDataRequests
+        SaveAutopollEnable = AutopollEnable
         DisableControllerDataRequests = True
         AutopollEnable = False
         InModalStep = True
@@ -93,8 +93,8 @@ Public Class frmVelAdjust
         Finally
             InModalStep = False
         End Try
-        DisableControllerDataRequests = currentEnumVal
-        AutopollEnable = currentEnumVal2
+        DisableControllerDataRequests = SaveDisableControllerDataRequests
+        AutopollEnable = SaveAutopollEnable
         NeedToCommitToFlash = True
         txtVelocityAdjust.BackColor = Color.White
         cmdUpdateController.Visible = False
@@ -456,17 +456,13 @@ Public Class frmVelAdjust
     End Sub
 
     Friend Sub SaveCalDataToDisk()
-        Dim AutoPollState As CheckState
         Dim FileExistsFlag As Boolean
         Dim bufwrite As String
         Dim filename As String
-        Dim currentEnumVal As Integer
 
-        currentEnumVal = SleepX
         ' Releases file number 1 in case an earlier write left it open.
         FileClose(1)
 
-        AutoPollState = frmCommunications.chkAutoPollEnable.CheckState
         frmSystem.SaveFileDialog1.Filter = "*.csv|*.csv|*.*|*.*"
         ' The name is cleared before the dialog so that Cancel can be detected as an empty
         ' FileName.
