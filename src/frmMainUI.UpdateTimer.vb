@@ -346,8 +346,8 @@ Partial Public Class frmMainUI
         If Val(AVCConfiguration.KiCal_Filter) > 0 Then lblDtuneActiveI.Visible = True Else lblDtuneActiveI.Visible = False
         If Val(AVCConfiguration.KpCal_Filter) > 0 Then lblDtuneActiveP.Visible = True Else lblDtuneActiveP.Visible = False
         'DISPLAY ON CONFIG TAB******************
-        If OkTc(2) = True Then If AVCConfiguration.DtuneActive = False Then txtPidP.Text = Str(Format(Val(AVCConfiguration.flPid_P) * 100, "#.00")) Else txtPidP.Text = Str((Format(Val(AVCMeasuredData.DtuneKp) * 100, "#.00")))
-        If OkTc(3) = True Then If AVCConfiguration.DtuneActive = False Then txtPidI.Text = Str(Format(Val(AVCConfiguration.flPid_I) * 10000, "#.00")) Else txtPidI.Text = Str(Format(Val(AVCMeasuredData.DtuneKi) * 10000, "#.00"))
+        If OkTc(2) = True Then If AVCConfiguration.DtuneActive = False Then txtPidP.Text = Str(Format(Val(AVCConfiguration.flPid_P) * Pmult, "#.00")) Else txtPidP.Text = Str((Format(Val(AVCMeasuredData.DtuneKp) * Pmult, "#.00")))
+        If OkTc(3) = True Then If AVCConfiguration.DtuneActive = False Then txtPidI.Text = Str(Format(Val(AVCConfiguration.flPid_I) * Imult, "#.00")) Else txtPidI.Text = Str(Format(Val(AVCMeasuredData.DtuneKi) * Imult, "#.00"))
         If OkTc(6) = True Then txtLowerLimit.Text = AVCConfiguration.actLimit_lo
         If OkTc(5) = True Then txtUpperLimit.Text = AVCConfiguration.actLimit_high
         '***************

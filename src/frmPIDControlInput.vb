@@ -54,8 +54,8 @@ Public Class frmPIDControlInput
         ' These divisors undo the display scaling in RefreshScreenData: P 150 is sent as 1.5, I 25
         ' as 0.0025, deadband 5 as 0.05. D comes from the hidden read-only box. flPid_A and the
         ' BACnet priority are resent unchanged from the stored configuration.
-        frmCommunications.SendMessage("flPid= " & Str(Val(txtPidP.Text) / 100) & "," & _
-                                                  Str(Val(txtPidI.Text) / 10000) & "," & _
+        frmCommunications.SendMessage("flPid= " & Str(Val(txtPidP.Text) / Pmult) & "," & _
+                                                  Str(Val(txtPidI.Text) / Imult) & "," & _
                                                   txtPidD.Text & "," & _
                                                   AVCConfiguration.flPid_A & "," & _
                                                   Str(Val(txtControlDeadband.Text) / 100) & "," & _
@@ -208,11 +208,11 @@ Public Class frmPIDControlInput
                 End If
                 If OkTc(2) = True Then
                     ' P is shown ×100, so stored 0.015 shows as 1.5.
-                    txtPidP.Text = Str(Format(Val(AVCConfiguration.flPid_P) * 100, "#.00"))
+                    txtPidP.Text = Str(Format(Val(AVCConfiguration.flPid_P) * Pmult, "#.00"))
                     txtPidP.BackColor = Color.White
                 End If
                 If OkTc(3) = True Then
-                    txtPidI.Text = Str(Format(Val(AVCConfiguration.flPid_I) * 10000, "#.00"))
+                    txtPidI.Text = Str(Format(Val(AVCConfiguration.flPid_I) * Imult, "#.00"))
                     txtPidI.BackColor = Color.White
                 End If
                 If OkTc(5) = True Then
