@@ -188,7 +188,7 @@ Partial Module Module2_PublicFunctions
 
             Select Case TimePeriod
                 Case "Days"
-                    ReturnValue = Convert.ToInt32(diff.Days)
+                    ReturnValue = diff.Days
                 Case "Hours"
                     ReturnValue = Convert.ToInt32(Math.Truncate(diff.TotalHours))
                 Case "Minutes"

@@ -198,7 +198,7 @@ Public Class frmUnitsSelect
     Private Sub cmboUiDisplayPrecision_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmboUiDisplayPrecision.SelectedIndexChanged
 
         UiDisplayPrecision = CStr(cmboUiDisplayPrecision.SelectedItem)
-        UiDisplayPrecisionIndex = CInt(cmboUiDisplayPrecision.SelectedIndex)
+        UiDisplayPrecisionIndex = cmboUiDisplayPrecision.SelectedIndex
         If UiUnits = 0 Then
             UiDisplayPrecision = CStr(0)
             UiDisplayPrecisionIndex = 0
@@ -217,7 +217,7 @@ Public Class frmUnitsSelect
 
     Private Sub cmboUiDisplayPrecision_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmboUiDisplayPrecision.SelectionChangeCommitted
         UiDisplayPrecision = CStr(cmboUiDisplayPrecision.SelectedItem)
-        UiDisplayPrecisionIndex = CInt(cmboUiDisplayPrecision.SelectedIndex)
+        UiDisplayPrecisionIndex = cmboUiDisplayPrecision.SelectedIndex
 
         If UiUnits = 0 Then
             UiDisplayPrecision = CStr(0)
