@@ -338,21 +338,20 @@ Partial Public Class frmMainUI
     ''' bulletin check runs at most once.
     ''' </summary>
     Sub CheckForServiceBulletins()
-        Dim ACP1 As Boolean
-        Dim AP1 As Boolean
-        ACP1 = DisableControllerDataRequests 'Saves current value so it can be restored
-        AP1 = AutopollEnable 'Saves current value so it can be restored
+        Dim SaveDisableControllerDataRequests As Boolean
+        Dim SaveAutopollEnable As Boolean
+        SaveDisableControllerDataRequests = DisableControllerDataRequests 'Saves current value so it can be restored
+        SaveAutopollEnable = AutopollEnable 'Saves current value so it can be restored
         ' Controller polling is suspended during the check. The saved flags are restored
         ' afterwards rather than forced on, so an earlier pause stays in effect.
         DisableControllerDataRequests = True
         AutopollEnable = False
         If FirmwareUpdateMessage = False Then
             FirmwareUpdateMessage = True
-            Dim response As Integer
-            response = CheckForVersionServiceBulletin(FirmwareLevelTest)
+            CheckForVersionServiceBulletin(FirmwareLevelTest)
         End If
-        DisableControllerDataRequests = ACP1 'Restores previous value
-        AutopollEnable = AP1 'Restores previous value
+        DisableControllerDataRequests = SaveDisableControllerDataRequests 'Restores previous value
+        AutopollEnable = SaveAutopollEnable 'Restores previous value
     End Sub
 #End Region
 
