@@ -68,8 +68,8 @@ Partial Module Module2_PublicFunctions
         ' under the same name is lost as soon as this line runs.
         FileOpen(1, filename, OpenMode.Output)
 
-        ' With the port closed nothing is queried. The file just opened is closed empty, and the
-        ' shared closing lines below still run.
+        ' The port was open at the check above; should it close since, nothing is queried and
+        ' the shared closing lines below still run.
         If frmCommunications.SerialPort1.IsOpen = True Then
             ' SleepX is the pause in milliseconds after each send, before the wait starts. Up to
             ' 51 queries are sent on every firmware level, and up to 67 with all optional ones. At
@@ -2719,8 +2719,8 @@ Partial Module Module2_PublicFunctions
             End If
 
         Else
-            ' Reached only when the port is closed. The restore and the saved message below still
-            ' follow.
+            ' Reached only when the port closed after the check above. The restore and the saved
+            ' message below still follow.
             AutopollEnable = 0
         End If
         ' Shared end for the normal path and the closed-port path. Timeouts leave earlier through
@@ -2728,8 +2728,8 @@ Partial Module Module2_PublicFunctions
         FileClose(1)
         frmCommunications.chkAutoPollEnable.CheckState = TempCurrentCheckState
         SleepX = tempSavedSleepX
-        ' Shown only after every query has finished, or when the port was closed. A timeout exits
-        ' before this point.
+        ' Shown only after every query has finished, or when the port closed meanwhile. A
+        ' timeout exits before this point.
         MsgBox("Configuration has been saved To Disk", MsgBoxStyle.OkOnly, "Save To Disk")
 
     End Sub

@@ -51,8 +51,8 @@ Public Class frmCfmAdjust
         Dim FullScaleRatio2 As Double
 
         If AVCConfiguration.actCh < 3 Then
-            ' In single-channel mode only channel 1 is rewritten, and channel 2 is sent as last
-            ' read.
+            ' In single-channel mode channel 1 takes the totals unless its own box was edited,
+            ' and channel 2 is sent as last read.
             If txtSensorPair1CfmAdjust.BackColor <> Color.Yellow Then txtSensorPair1CfmAdjust.Text = txtCfmAdjust.Text
             If txtSensorPair1FullScaleCfm.BackColor <> Color.Yellow Then txtSensorPair1FullScaleCfm.Text = ConvertUiUnitsToCfm(lblFullScaleCfm.Text)
         Else

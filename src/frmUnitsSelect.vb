@@ -192,7 +192,8 @@ Public Class frmUnitsSelect
     End Sub
 
     ''' <summary>
-    ''' For any unit except index 0, choosing "0" is pushed up to "0.". Setting SelectedIndex raises
+    ''' For any unit except index 0, choosing "0" is pushed up to "0." where the list holds it (FPM
+    ''' leaves "0" alone). Setting SelectedIndex raises
     ''' this event again, and the second pass then passes the check. Unit index 0 always stores "0".
     ''' </summary>
     Private Sub cmboUiDisplayPrecision_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmboUiDisplayPrecision.SelectedIndexChanged
