@@ -118,8 +118,8 @@ Class clsLEDC
         varSplit = strResp.Split(":")
 
         If varSplit(0) = "LEDCD" Or varSplit(0) = "LEDC" Then
-            ' Keeps the text after the first four characters, so "LEDCD" yields "D".
-            eLEDCType = Right(varSplit(0), varSplit(0).Length - 4)
+            ' The identifier is the type's own name, so "LEDCD" gives eLEDC_Type.LEDCD.
+            eLEDCType = [Enum].Parse(GetType(eLEDC_Type), varSplit(0))
         Else
             strStatusMessage = "Controller not determined: " & varSplit(0)
             Exit Sub

@@ -426,6 +426,8 @@ Public Class frmSystem
                 MsgBox(ex.ToString)
                 MsgBox(ex.Message)
                 MsgBox(ex.StackTrace)
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Update Controller Firmware")
             End If
         End Try
 

@@ -181,4 +181,26 @@ Public Class CommunicationsTests
                    End With
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AnLedcIsKnownByEitherIdentifier()
+        ' a socat pair stands in for the LEDC's line; its device end says who it is
+        Dim Dir As String = Path.Combine(Path.GetTempPath(), "ledc" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(Dir)
+        Dim Line As Process = Process.Start("socat", "pty,raw,echo=0,link=" & Dir & "/a pty,raw,echo=0,link=" & Dir & "/b")
+        Try
+            Threading.Thread.Sleep(500)
+            For Each Id In {"LEDC", "LEDCD"}
+                Using Device As New IO.Ports.SerialPort(Dir & "/b", 19200), Port As New IO.Ports.SerialPort(Dir & "/a", 19200)
+                    ' opened here, as Mono's SerialPort has no DiscardNull for OpenSerialPort to set
+                    Device.Open()
+                    Port.Open()
+                    Device.Write(Id & ":Hood" & vbCr)
+                    Assert.Equal(Id & ":  Connected successfully", New clsLEDC(Dir & "/a", Port).Status())
+                End Using
+            Next
+        Finally
+            Line.Kill()
+        End Try
+    End Sub
 End Class
